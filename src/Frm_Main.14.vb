@@ -55,6 +55,9 @@ Partial Public Class Frm_Main
             ctrl.ForeColor = Color.Black
         Next
         ButtonVerifier.Enabled = True
+        ' « Générer » regenerates through ButtonGenerer_Click alone: the Menu_Click that the exercise has just added is
+        ' taken off again, so one click builds the questions once, whatever menu choices came before.
+        RemoveHandler ButtonGenerer.Click, AddressOf Menu_Click
         ' min and max are read back from the boxes, so they must hold whole numbers here.
         min = CInt(ExtendedTextboxMin.Text)
         max = CInt(ExtendedTextboxMax.Text)

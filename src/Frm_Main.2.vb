@@ -48,6 +48,7 @@ Partial Public Class Frm_Main
     Private Sub ButtonGenerer_Click(sender As Object, e As EventArgs) Handles ButtonGenerer.Click
         'Supprimer le bouton tant qu'une valeur n'a pas été choisie.
         ButtonGenerer.Enabled = False
+        Menu_Click(sender, e)
     End Sub
 
     Private Sub Ajouter1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Ajouter1ToolStripMenuItem.Click
@@ -285,6 +286,9 @@ Partial Public Class Frm_Main
         sIdExo = "C2ca04a"
         sConsigne = sIdExo & vbNewLine & "Maîtriser le répertoire additif (tables d’addition + 1) : sommes de deux nombres inférieurs à 10."
         LabelArdoise.Text = sConsigne
+        MinMaxEnabled = False
+        Nettoyer()
+        NbDigitsInDecimalPart = 0
         CalculerPairQuestionReponse(1, 10, True, "+", 1, 1, False, 1)
     End Sub
 

@@ -1,8 +1,14 @@
+Imports System.Globalization
+Imports System.Text.RegularExpressions
+
 ''' <summary>
 ''' Aides des tests : la fenêtre principale ouverte comme au démarrage, ses contrôles et ses menus retrouvés par leur nom,
-''' et les fenêtres modales (MessageBox, Frm_About, Dialog1) lues puis fermées pendant une action.
+''' les fenêtres modales (MessageBox, Frm_About, Dialog1) lues puis fermées pendant une action, et les réponses justes
+''' aux questions des exercices.
 ''' </summary>
 Module Aides
+
+    ReadOnly Francais As New CultureInfo("fr-FR")
 
     Function OuvrirFenetrePrincipale() As Frm_Main
         Dim fenetre As New Frm_Main
@@ -48,6 +54,57 @@ Module Aides
             action()
         End Using
         Return titres
+    End Function
+
+    Function Ligne(fenetre As Frm_Main, colonne As Integer, rang As Integer) As Control
+        Return Controle(Of TableLayoutPanel)(fenetre, "TableLayoutPanel1").GetControlFromPosition(colonne, rang)
+    End Function
+
+    Function Questions(fenetre As Frm_Main) As List(Of String)
+        Return Enumerable.Range(0, 10).Select(Function(rang) Ligne(fenetre, 0, rang).Text).ToList()
+    End Function
+
+    ''' <summary>La réponse juste à une question, sous les formes que prennent les questions des exercices.</summary>
+    Function Reponse(question As String) As Double
+        Dim n = Regex.Matches(question, "\d{1,3}(?:[\u00A0 ]\d{3})+(?:,\d+)?|\d+(?:,\d+)?").Cast(Of Match).
+            Select(Function(m) Double.Parse(m.Value, NumberStyles.Number, Francais)).ToArray()
+        Select Case True
+            Case question.StartsWith("De ") : Return Math.Abs(n(1) - n(0))
+            Case question.StartsWith("La moitié de") : Return n(0) / 2
+            Case question.StartsWith("Le double de") : Return n(0) * 2
+            Case question.StartsWith("Le quart de") : Return n(0) / 4
+            Case question.StartsWith("Le quadruple de") : Return n(0) * 4
+            Case question.Contains("est le triple") : Return n(0) / 3
+            Case question.Contains("est le tiers") : Return n(0) * 3
+            Case question.Contains("est le quart") : Return n(0) * 4
+            Case question.Contains("est la moitié") : Return n(0) * 2
+            Case question.Contains("est le double") : Return n(0) / 2
+            Case question.Contains("est le quadruple") : Return n(0) / 4
+            Case question.Contains("est le dixème") : Return n(0) * 10
+            Case question.Contains("c'est") : Return n(0) / n(1)
+            Case question.Contains("+ ? =") : Return n(1) - n(0)
+            Case question.Contains("- ? =") : Return n(0) - n(1)
+            Case question.Contains("= ? x") : Return Math.Floor(n(0) / n(1))
+            Case Regex.IsMatch(question, "= .* \+ \?") : Return n(0) - n(1)
+            Case question.Contains(" + ") : Return n.Sum()
+            Case question.Contains(" - ") : Return n(0) - n(1)
+            Case question.Contains(" x ") : Return n(0) * n(1)
+            Case question.Contains(" ÷ ") : Return n(0) / n(1)
+        End Select
+        Throw New FormatException("Question inconnue : " & question)
+    End Function
+
+    ''' <summary>
+    ''' Écrit sur chaque ligne la réponse juste à sa question, arrondie comme « Vérifier » arrondit la solution
+    ''' (à NbDigitsInDecimalPart décimales), puis clique « Vérifier ». Rend le score.
+    ''' </summary>
+    Function RepondreJusteEtVerifier(fenetre As Frm_Main) As String
+        Dim nbDecimales = CInt(GetType(Frm_Main).GetField("NbDigitsInDecimalPart", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(fenetre))
+        For rang = 0 To 9
+            Ligne(fenetre, 1, rang).Text = Math.Round(Reponse(Ligne(fenetre, 0, rang).Text), nbDecimales, MidpointRounding.AwayFromZero).ToString(Francais)
+        Next
+        Controle(Of Button)(fenetre, "ButtonVerifier").PerformClick()
+        Return Controle(Of Label)(fenetre, "LabelScore").Text
     End Function
 
 End Module
