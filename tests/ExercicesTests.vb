@@ -1,9 +1,9 @@
 Public Class ExercicesTests
 
-    ''' <summary>Les exercices : les feuilles des menus Cycle 2 et Cycle 3, sauf les tables de Cycle 3 et les grilles.</summary>
-    Shared Function Exercices(fenetre As Form) As List(Of ToolStripMenuItem)
+    ''' <summary>Les exercices : les feuilles des menus des cycles, sauf les tables de Cycle 3 et les grilles.</summary>
+    Shared Function Exercices(fenetre As Form, ParamArray cycles As String()) As List(Of ToolStripMenuItem)
         Dim exclus = {"TablesToolStripMenuItem3", "TablesToolStripMenuItem2", "GrilleDesCompétencesToolStripMenuItem", "GrilleDeCompétencesToolStripMenuItem"}
-        Return {"Cycle2ToolStripMenuItem", "Cycle3ToolStripMenuItem"}.
+        Return cycles.
             SelectMany(Function(cycle) SousMenus(Menu(fenetre, cycle).DropDownItems)).
             Where(Function(item) item.DropDownItems.Count = 0 AndAlso Not exclus.Contains(item.Name)).ToList()
     End Function
@@ -15,7 +15,7 @@ Public Class ExercicesTests
         Dim echecs As New List(Of String)
         Using fenetre = OuvrirFenetrePrincipale()
             Controle(Of CheckBox)(fenetre, "CheckBoxMixTables").Checked = melanger
-            For Each exercice In Exercices(fenetre)
+            For Each exercice In Exercices(fenetre, "Cycle2ToolStripMenuItem", "Cycle3ToolStripMenuItem")
                 Dim score As String
                 Try
                     FermerLesFenetresModales(Sub() exercice.PerformClick())
