@@ -56,6 +56,11 @@ Module Aides
         Return titres
     End Function
 
+    ''' <summary>Lève un évènement protégé du contrôle (OnKeyDown, OnKeyPress, OnValidating…) comme le clavier ou le focus le lèvent.</summary>
+    Sub Lever(controle As Control, methode As String, e As EventArgs)
+        GetType(Control).GetMethod(methode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controle, {e})
+    End Sub
+
     Function Ligne(fenetre As Frm_Main, colonne As Integer, rang As Integer) As Control
         Return Controle(Of TableLayoutPanel)(fenetre, "TableLayoutPanel1").GetControlFromPosition(colonne, rang)
     End Function

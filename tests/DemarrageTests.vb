@@ -38,4 +38,11 @@ Public Class DemarrageTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Quitter_FermeLaFenetrePrincipale()
+        Dim fenetre = OuvrirFenetrePrincipale()
+        Menu(fenetre, "QuitterToolStripMenuItem").PerformClick()
+        Assert.True(fenetre.IsDisposed)
+    End Sub
+
 End Class
