@@ -47,8 +47,8 @@ Partial Class Dialog1
         Me.DataGridViewAddition.Location = New System.Drawing.Point(12, 28)
         Me.DataGridViewAddition.Name = "DataGridViewAddition"
         Me.DataGridViewAddition.ReadOnly = True
-        Me.DataGridViewAddition.RowHeadersWidth = 45
-        Me.DataGridViewAddition.Size = New System.Drawing.Size(420, 270)
+        Me.DataGridViewAddition.RowHeadersWidth = 50
+        Me.DataGridViewAddition.Size = New System.Drawing.Size(420, 245)
         Me.DataGridViewAddition.TabIndex = 0
         '
         'LabelMultiplication
@@ -66,13 +66,13 @@ Partial Class Dialog1
         Me.DataGridViewMultiplication.Location = New System.Drawing.Point(444, 28)
         Me.DataGridViewMultiplication.Name = "DataGridViewMultiplication"
         Me.DataGridViewMultiplication.ReadOnly = True
-        Me.DataGridViewMultiplication.RowHeadersWidth = 45
-        Me.DataGridViewMultiplication.Size = New System.Drawing.Size(420, 270)
+        Me.DataGridViewMultiplication.RowHeadersWidth = 50
+        Me.DataGridViewMultiplication.Size = New System.Drawing.Size(420, 245)
         Me.DataGridViewMultiplication.TabIndex = 1
         '
         'OK_Button
         '
-        Me.OK_Button.Location = New System.Drawing.Point(706, 310)
+        Me.OK_Button.Location = New System.Drawing.Point(706, 285)
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.Size = New System.Drawing.Size(75, 23)
         Me.OK_Button.TabIndex = 2
@@ -81,7 +81,7 @@ Partial Class Dialog1
         'Cancel_Button
         '
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Cancel_Button.Location = New System.Drawing.Point(789, 310)
+        Me.Cancel_Button.Location = New System.Drawing.Point(789, 285)
         Me.Cancel_Button.Name = "Cancel_Button"
         Me.Cancel_Button.Size = New System.Drawing.Size(75, 23)
         Me.Cancel_Button.TabIndex = 3
@@ -93,7 +93,7 @@ Partial Class Dialog1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel_Button
-        Me.ClientSize = New System.Drawing.Size(876, 345)
+        Me.ClientSize = New System.Drawing.Size(876, 320)
         Me.Controls.Add(Me.LabelAddition)
         Me.Controls.Add(Me.DataGridViewAddition)
         Me.Controls.Add(Me.LabelMultiplication)
