@@ -1,6 +1,3 @@
-Imports System.Globalization
-Imports System.Text.RegularExpressions
-
 ''' <summary>
 ''' Aides des tests : la fenêtre principale ouverte comme au démarrage, ses contrôles et ses menus retrouvés par leur nom,
 ''' les fenêtres modales (MessageBox, Frm_About, Dialog1) lues puis fermées pendant une action, et les réponses justes

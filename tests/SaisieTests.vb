@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Public Class SaisieTests
 
     <Fact>
