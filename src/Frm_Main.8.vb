@@ -263,7 +263,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
         ExtendedTextboxMin.Text = "15000" : min = 15000
         ExtendedTextboxMax.Text = "99999" : max = 99999
 
-        LaListeDesQuestionGauche = Utility.GenArrayNbresEntiersSansZero(min, max, 3, 10, True)
+        LaListeDesQuestionGauche = Utility.GenArrayNbresEntiersSansZero(min, max, 4, 10, True)
         If CheckBoxMixTables.Checked = False Then
             LaListeDesQuestionGauche.Sort()
             LaListeDesQuestionGauche.Reverse()

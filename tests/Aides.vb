@@ -66,10 +66,15 @@ Module Aides
         Return Enumerable.Range(0, 10).Select(Function(rang) Ligne(fenetre, 0, rang).Text).ToList()
     End Function
 
+    ''' <summary>Les nombres d'une question, écrits à la française (groupes de chiffres, virgule décimale).</summary>
+    Function Nombres(question As String) As Double()
+        Return Regex.Matches(question, "\d{1,3}(?:[\u00A0 ]\d{3})+(?:,\d+)?|\d+(?:,\d+)?").Cast(Of Match).
+            Select(Function(m) Double.Parse(m.Value, NumberStyles.Number, Francais)).ToArray()
+    End Function
+
     ''' <summary>La réponse juste à une question, sous les formes que prennent les questions des exercices.</summary>
     Function Reponse(question As String) As Double
-        Dim n = Regex.Matches(question, "\d{1,3}(?:[\u00A0 ]\d{3})+(?:,\d+)?|\d+(?:,\d+)?").Cast(Of Match).
-            Select(Function(m) Double.Parse(m.Value, NumberStyles.Number, Francais)).ToArray()
+        Dim n = Nombres(question)
         Select Case True
             Case question.StartsWith("De ") : Return Math.Abs(n(1) - n(0))
             Case question.StartsWith("La moitié de") : Return n(0) / 2

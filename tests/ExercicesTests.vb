@@ -38,4 +38,30 @@ Public Class ExercicesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Les exercices « sans retenue » des deux cycles : chiffre à chiffre, une somme ne dépasse pas 9 et une différence
+    ''' n'emprunte pas.
+    ''' </summary>
+    <Fact>
+    Sub SansRetenue_AucuneQuestionNeDemandeDeRetenue()
+        Dim retenues As New List(Of String)
+        Using fenetre = OuvrirFenetrePrincipale()
+            For Each nom In {"AdditionsSansRetenuesToolStripMenuItem", "SoustractionSansRetenueToolStripMenuItem", "AdditionsSansRetenueToolStripMenuItem", "SoustractionsSansRetenueToolStripMenuItem"}
+                Dim item = Menu(fenetre, nom)
+                For Each exercice In If(item.HasDropDownItems, SousMenus(item.DropDownItems), {item})
+                    FermerLesFenetresModales(Sub() exercice.PerformClick())
+                    For Each question In Questions(fenetre)
+                        Dim n = Nombres(question).Select(Function(x) CInt(x)).ToArray()
+                        Dim addition = question.Contains(" + ")
+                        Do While n(0) > 0 OrElse n(1) > 0
+                            If If(addition, n(0) Mod 10 + n(1) Mod 10 > 9, n(0) Mod 10 < n(1) Mod 10) Then retenues.Add($"{exercice.Name} : {question}")
+                            n = {n(0) \ 10, n(1) \ 10}
+                        Loop
+                    Next
+                Next
+            Next
+        End Using
+        Assert.Empty(retenues)
+    End Sub
+
 End Class
