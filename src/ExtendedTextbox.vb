@@ -191,6 +191,7 @@ Public Class ExtendedTextbox : Inherits TextBox
     End Property
 
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
+        MyBase.OnGotFocus(e)
         ' With HighlightText the whole text is selected. Otherwise the selection is cleared first
         ' and the caret is moved to the end.
         If _mbHighlightText Then
@@ -203,6 +204,7 @@ Public Class ExtendedTextbox : Inherits TextBox
     End Sub
 
     Protected Overrides Sub OnKeyDown(ByVal e As System.Windows.Forms.KeyEventArgs)
+        MyBase.OnKeyDown(e)
         ' The key name is compared in lower case. "decimal" is the keypad point and "multiply" is
         ' the keypad star. The KeyPress that follows reads the recorded value.
         Select Case e.KeyCode.ToString().ToLower()
@@ -220,6 +222,7 @@ Public Class ExtendedTextbox : Inherits TextBox
     Protected Overrides Sub OnKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim liKeyAscii As Int32
 
+        MyBase.OnKeyPress(e)
         ' --- On applique un filtre uniquement sur les frappes qui ne sont pas remplacées
         liKeyAscii = Asc(e.KeyChar)
         ' Backspace and Enter pass every filter, so the text can still be edited and Enter still
@@ -245,6 +248,7 @@ Public Class ExtendedTextbox : Inherits TextBox
         ' Runs on leaving the control and only when TrimSpaces is set. Inner spaces stay, so "  a
         ' b " becomes "a  b".
         If _mbTrimSpaces Then Text = Text.Trim()
+        MyBase.OnLeave(e)
     End Sub
 
     Private Sub AllowLettersOnly(ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -288,11 +292,11 @@ Public Class ExtendedTextbox : Inherits TextBox
 
         lbSkipKey = False
         Select Case ltChar
-            ' The minus sign is accepted only when MinusSign is set and the caret is at position
-            ' 0.
+            ' The minus sign is accepted only when MinusSign is set, the caret is at position 0
+            ' and the text holds no minus sign yet.
             Case mtMinus
                 If _mbMinusSign Then
-                    If Me.SelectionStart > 0 Then lbSkipKey = True
+                    If Me.SelectionStart > 0 OrElse Text.IndexOf(mtMinus) > -1 Then lbSkipKey = True
                 Else
                     lbSkipKey = True
                 End If

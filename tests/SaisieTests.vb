@@ -22,6 +22,12 @@ Public Class SaisieTests
     Sub CaseReponse_GardeChiffresEtUneVirguleRefuseLettresEtMoinsPuisRegroupeEnSortant()
         Using fenetre = OuvrirFenetrePrincipale()
             Dim boite = Controle(Of ExtendedTextbox)(fenetre, "ExtendedTextbox1")
+            Dim evenements As New List(Of String)
+            AddHandler boite.GotFocus, Sub() evenements.Add("GotFocus")
+            AddHandler boite.KeyDown, Sub() evenements.Add("KeyDown")
+            AddHandler boite.KeyPress, Sub() evenements.Add("KeyPress")
+            AddHandler boite.Leave, Sub() evenements.Add("Leave")
+            Lever(boite, "OnGotFocus", EventArgs.Empty)
             Dim taper = Function(touche As Keys, caractere As Char)
                             Lever(boite, "OnKeyDown", New KeyEventArgs(touche))
                             Dim frappe As New KeyPressEventArgs(caractere)
@@ -34,6 +40,8 @@ Public Class SaisieTests
             Assert.Equal("1234,5", boite.Text)
             Lever(boite, "OnValidating", New CancelEventArgs)
             Assert.Equal("1" & ChrW(160) & "234,5", boite.Text)
+            Lever(boite, "OnLeave", EventArgs.Empty)
+            Assert.Equal({"GotFocus", "KeyDown", "KeyPress", "Leave"}, evenements.Distinct().OrderBy(Function(nom) nom))
         End Using
     End Sub
 
