@@ -45,8 +45,12 @@ Public Class Form1
             LabelDigits.Text = "Nombre de chiffres = " & result.ToString
 
             ' CInt rounds halves to the even neighbour: 2.5 gives 2 and 3.5 gives 4. Values
-            ' outside the Integer range throw.
-            TextBoxCint.Text = CInt(TextBoxNumber.Text)
+            ' outside the Integer range leave the box empty.
+            Try
+                TextBoxCint.Text = CInt(TextBoxNumber.Text)
+            Catch ex As OverflowException
+                TextBoxCint.Text = ""
+            End Try
             ' Fix drops the fraction toward zero: -2.7 gives -2.
             TextBoxFix.Text = Fix(TextBoxNumber.Text)
             TextBoxCdbl.Text = CDbl(TextBoxNumber.Text)
@@ -58,7 +62,9 @@ Public Class Form1
                 ' The minus sign stays with the whole part: "-98,23" splits into "-98" and "23".
                 TextBoxPartEnt.Text = Split(TextBoxNumber.Text, mtDecimal)(0)
                 TextBoxPartDeci.Text = Split(TextBoxNumber.Text, mtDecimal)(1)
-
+            Else
+                TextBoxPartEnt.Text = TextBoxNumber.Text
+                TextBoxPartDeci.Text = ""
             End If
 
 

@@ -10,6 +10,13 @@ Public Class Form1Tests
             Dim cases = {"TextBoxCint", "TextBoxFix", "TextBoxCdbl", "TextBoxCSng", "TextBoxPartEnt", "TextBoxPartDeci", "TextBoxSansRetenue"}
             Assert.Equal({"98", "98", "98,23", "98,23", "98", "23", "1,77"}, cases.Select(Function(nom) Controle(Of TextBox)(banc, nom).Text))
             Assert.Equal("Nombre de chiffres = 2", Controle(Of Label)(banc, "LabelDigits").Text)
+            ' Un entier après un décimal : ses parties remplacent celles du précédent ; hors des Integer, Cint reste vide.
+            For Each nombre In {"7", "3000000000"}
+                Controle(Of TextBox)(banc, "TextBoxNumber").Text = nombre
+                Controle(Of Button)(banc, "ButtonConvertir").PerformClick()
+                Assert.Equal({nombre, ""}, {"TextBoxPartEnt", "TextBoxPartDeci"}.Select(Function(nom) Controle(Of TextBox)(banc, nom).Text))
+            Next
+            Assert.Equal({"", "3000000000"}, {"TextBoxCint", "TextBoxCdbl"}.Select(Function(nom) Controle(Of TextBox)(banc, nom).Text))
         End Using
     End Sub
 
