@@ -3,8 +3,8 @@ Option Explicit On
 Public Class Utility
 
     ''' <summary>
-    ''' IComparer that returns a random order for unequal items, for use with a sort. Next(-1, 1)
-    ''' yields only -1 or 0, because its upper bound is exclusive.
+    ''' IComparer that returns a random order for unequal items, for use with a sort. Next(-1, 2)
+    ''' yields -1, 0 or 1, because its upper bound is exclusive.
     ''' </summary>
     Public Class Melangeur
         Implements IComparer
@@ -16,7 +16,7 @@ Public Class Utility
         End Sub
 
         Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
-            Return If(Equals(x, y), 0, rnd.[Next](-1, 1))
+            Return If(Equals(x, y), 0, rnd.[Next](-1, 2))
         End Function
     End Class
     
@@ -243,7 +243,7 @@ Public Class Utility
         Dim last As Integer = order.Length - 1
         For i As Integer = 0 To last
             temp = order(i)
-            Diddle = RndGen.Next(0, last + 1)
+            Diddle = RndGen.Next(i, last + 1)
             order(i) = order(Diddle)
             order(Diddle) = temp
         Next
@@ -252,11 +252,11 @@ Public Class Utility
     End Function
 
     ''' <summary>
-    ''' Next(i) returns 0..i-1, so each visited position is swapped with a strictly lower index.
+    ''' Next(i + 1) returns 0..i, so each visited position is swapped with itself or a lower index.
     ''' </summary>
     Public Shared Sub ShuffleArray(ByVal array() As Integer)
-        For i As Integer = array.Length - 1 To 2 Step -1
-            Dim ndx = _shuffleRnd.Next(i)
+        For i As Integer = array.Length - 1 To 1 Step -1
+            Dim ndx = _shuffleRnd.Next(i + 1)
             Dim temp = array(i)
             array(i) = array(ndx)
             array(ndx) = temp
@@ -265,8 +265,8 @@ Public Class Utility
 
     Public Shared Sub Shuffle2(ByVal array() As Integer)
 
-        ' A new generator is created on every call, separate from RndGen.
-        Dim RandomGen As New Random
+        ' The shared generator, so calls in quick succession do not repeat the same order.
+        Dim RandomGen As Random = RndGen
 
         Dim n As Integer = array.Length
 
@@ -315,7 +315,7 @@ Public Class Utility
     End Function
 
     Public Shared Function FindASuitableNumberWithoutRetenue(ByVal LeNbre As Integer) As Integer
-        Dim NbDigits As Integer = CInt(Math.Log10(LeNbre))
+        Dim NbDigits As Integer = Len(LeNbre.ToString())
         Dim Rep, Firstdigit As Integer
         Dim PlaceValue As Integer
 
