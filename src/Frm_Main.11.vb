@@ -78,7 +78,7 @@ Partial Public Class Frm_Main
         Couples(14, 1) = "250"
 
         Couples(15, 0) = "250 est le quart de"
-        Couples(15, 1) = "1 000"
+        Couples(15, 1) = "1000"
 
 
         Couples(16, 0) = "300 est le double de"
@@ -106,7 +106,7 @@ Partial Public Class Frm_Main
         Couples(23, 1) = "20"
 
         Couples(24, 0) = "100 est le dixème de"
-        Couples(24, 1) = "1 000"
+        Couples(24, 1) = "1000"
 
         Couples(25, 0) = "10 est le dixème de"
         Couples(25, 1) = "100"

@@ -401,10 +401,10 @@ Partial Public Class Frm_Main
 
                 Case 2
                     LaListeDesQuestionDroite = Utility.GenArrayNbresEntiers(LowD, HighD, 10, UniqueD)
-                    'dans le cas d'une soustraction
-                    'La partie Droite doit forcément plus petite
+                    'La partie Droite doit forcément être plus grande (G + ? = D),
+                    'ou plus petite dans le cas d'une soustraction (G - ? = D)
                     For i As Integer = 0 To 9
-                        If LaListeDesQuestionDroite(i) <= LaListeDesQuestionGauche(i) Then
+                        If (LaListeDesQuestionDroite(i) <= LaListeDesQuestionGauche(i)) Xor (Signe = "-") Then
                             SwapDandG(LaListeDesQuestionDroite(i), LaListeDesQuestionGauche(i))
                         End If
                     Next
@@ -489,7 +489,7 @@ Partial Public Class Frm_Main
 
                     Case "*"
                         For i As Integer = 9 To 0 Step -1
-                            LaListeDesSolutions.Add(LaListeDesQuestionDroite(i) / LaListeDesQuestionGauche(i))
+                            LaListeDesSolutions.Add(LaListeDesQuestionDroite(i) * LaListeDesQuestionGauche(i))
                         Next
 
                     Case "/"

@@ -407,14 +407,14 @@ Partial Public Class Frm_Main
 			Nettoyer()
 			NbDigitsInDecimalPart = 0
 
-			' The left operand is drawn between these bounds, 1 500 to 9 999, so the rounded-up
-			' right side stays within four or five digits.
+			' The left operand is drawn between these bounds, 1 500 to 9 999, in tens, so the
+			' rounded-up right side stays within four or five digits.
 			ExtendedTextboxMin.Text = "1 500"
 			min = 1500
 			ExtendedTextboxMax.Text = "9 999"
 			max = 9999
 
-			LaListeDesQuestionGauche = Utility.GenArrayNbresEntiers(min, max, 10, True)
+			LaListeDesQuestionGauche = Utility.GenArrayNbresEntiers(min \ 10, max \ 10, 10, True)
 			If Not CheckBoxMixTables.Checked Then
 				LaListeDesQuestionGauche.Sort()
 				LaListeDesQuestionGauche.Reverse()
@@ -424,6 +424,7 @@ Partial Public Class Frm_Main
 			Do
 				' As with the tens version, Droite's drawn values are discarded and every entry is
 				' replaced. For 1 360 + ? = 1 400 the stored answer is 40.
+				LaListeDesQuestionGauche(i) = LaListeDesQuestionGauche(i) * 10
 				LaListeDesQuestionDroite(i) = Utility.FindDCentaineSup(LaListeDesQuestionGauche(i))
 				LaListeDesSolutions.Add(LaListeDesQuestionDroite(i) - LaListeDesQuestionGauche(i))
 				i = i - 1

@@ -38,6 +38,49 @@ Public Class ExercicesTests
         End Using
     End Sub
 
+    <Fact>
+    Sub ComplementsALaCentaineSuperieure_LesNombresOntZeroUnites()
+        Using fenetre = OuvrirFenetrePrincipale()
+            Menu(fenetre, "ToolStripMenuItem41").PerformClick()
+            Assert.All(Questions(fenetre), Sub(question) Assert.Equal(0.0, Nombres(question)(0) Mod 10))
+        End Using
+    End Sub
+
+    ''' <summary>Les réponses « 1 000 » écrites dans le code se lisent aussi sous une culture dont le séparateur des milliers n'est pas l'espace.</summary>
+    <Fact>
+    Sub MultiplesDe250_SousUneCultureAnglaise_LesBonnesReponsesDonnentCentPourCent()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Using fenetre = OuvrirFenetrePrincipale()
+            Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+            Try
+                Menu(fenetre, "MultiplesDe250ToolStripMenuItem").PerformClick()
+                For rang = 0 To 9
+                    Ligne(fenetre, 1, rang).Text = CStr(Reponse(Ligne(fenetre, 0, rang).Text))
+                Next
+                Controle(Of Button)(fenetre, "ButtonVerifier").PerformClick()
+                Assert.Equal("100 % de réussite.", Controle(Of Label)(fenetre, "LabelScore").Text)
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>Des formes de CalculerPairQuestionReponse qu'aucun menu ne prend encore : « G - ? = D » et « G x D = » en dizaines.</summary>
+    <Fact>
+    Sub PairesSansMenu_LaSoustractionATrouRestePositiveEtLeProduitEstJuste()
+        Using fenetre = OuvrirFenetrePrincipale()
+            Dim construire = Sub(signe As String, typeDeQuestion As Integer)
+                                 Dim appeler = Sub(nom As String, arguments As Object()) GetType(Frm_Main).GetMethod(nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fenetre, arguments)
+                                 appeler("Nettoyer", {})
+                                 appeler("CalculerPairQuestionReponse", {20, 30, True, signe, 1, 9, False, typeDeQuestion})
+                             End Sub
+            construire("-", 2)
+            Assert.All(Questions(fenetre), Sub(question) Assert.True(Reponse(question) >= 0, question))
+            construire("*", 3)
+            Assert.Equal("100 % de réussite.", RepondreJusteEtVerifier(fenetre))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Les exercices « sans retenue » des deux cycles : chiffre à chiffre, une somme ne dépasse pas 9 et une différence
     ''' n'emprunte pas.
