@@ -330,7 +330,7 @@ Partial Public Class Frm_Main
         Dim IndexDesQuestions As New List(Of Integer)       'Créer la liste des index des questions
         ' Each drawn number selects one row for both the statement and its answer, so a question
         ' and its solution always come from the same row.
-        IndexDesQuestions = GenArrayNbresEntiers(1, 17, 10, True)    'La remplir
+        IndexDesQuestions = GenArrayNbresEntiers(0, 17, 10, True)    'La remplir
         ' This only gives the list ten slots. Each slot reached by a Label is then overwritten
         ' with the answer from column 1.
         LaListeDesSolutions = GenArrayNbresDeci(1, 17, 10, True)    'Créer la liste des réponses
@@ -725,7 +725,7 @@ Partial Public Class Frm_Main
     End Sub
 
     ''' <summary>
-    ''' Quotients like 60 ÷ 20, where the answer is the random factor.
+    ''' Quotients like 600 ÷ 20, where the answer is ten times the random factor.
     ''' </summary>
     Private Sub ToolStripMenuItem58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem58.Click
         sMenuClique = sender
@@ -761,10 +761,10 @@ Partial Public Class Frm_Main
 
         For i As Integer = 9 To 0 Step -1 'Faire le calcul du dividende
 
-            ' The divisor is scaled first and the dividend is built from the scaled value, so the
-            ' quotient is the random factor itself: 20 and factor 3 give 60 ÷ 20 = 3.
+            ' The divisor is scaled first and the dividend is built from the scaled value times ten,
+            ' so the quotient is ten times the random factor: 20 and factor 3 give 600 ÷ 20 = 30.
             LaListeDesQuestionDroite(i) = (LaListeDesQuestionDroite(i) * 10)  'Calculer le diviseur
-            LaListeDesQuestionGauche(i) = (LaListeDesQuestionDroite(i) * GenNbreEntier(1, 10))
+            LaListeDesQuestionGauche(i) = (LaListeDesQuestionDroite(i) * 10 * GenNbreEntier(1, 10))
 
             LaListeDesSolutions.Add(LaListeDesQuestionGauche(i) / LaListeDesQuestionDroite(i))  'Enregistrer la solution 
         Next

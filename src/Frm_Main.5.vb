@@ -334,7 +334,7 @@ Partial Public Class Frm_Main
             LaListeDesQuestionGauche.Sort()
             LaListeDesQuestionDroite.Sort()
             LaListeDesQuestionGauche.Reverse()
-            LaListeDesQuestionGauche.Reverse()
+            LaListeDesQuestionDroite.Reverse()
         End If
 
         'Génère les nombres puis les resultats puis les affiche
@@ -381,7 +381,7 @@ Partial Public Class Frm_Main
             LaListeDesQuestionGauche.Sort()
             LaListeDesQuestionDroite.Sort()
             LaListeDesQuestionGauche.Reverse()
-            LaListeDesQuestionGauche.Reverse()
+            LaListeDesQuestionDroite.Reverse()
         End If
 
         'Génère les nombres puis les resultats puis les affiche

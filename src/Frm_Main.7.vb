@@ -351,8 +351,8 @@ Partial Public Class Frm_Main
         LaListeDesQuestionGaucheDeci = Utility.GenArrayNbresDeci(15, 99, 10, True)
 
         If Not CheckBoxMixTables.Checked Then
-            LaListeDesQuestionGaucheDeci.Sort()
-            LaListeDesQuestionGaucheDeci.Reverse()
+            LaListeDesQuestionGauche.Sort()
+            LaListeDesQuestionGauche.Reverse()
         End If
 
         Dim LaListeDesQuestionDroiteDeci As New List(Of Double)
