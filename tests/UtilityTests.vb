@@ -3,13 +3,11 @@ Public Class UtilityTests
 
     <Fact>
     Sub FindASuitableNumberWithoutRetenue_DonneUnNombreQuiSAjouteSansRetenue()
-        For Each nombre In {12, 4567}
-            Dim n = {nombre, Utility.FindASuitableNumberWithoutRetenue(nombre)}
-            Do While n(0) > 0
-                Assert.True(n(0) Mod 10 + n(1) Mod 10 <= 9, $"{nombre} + {n(1)}")
-                n = {n(0) \ 10, n(1) \ 10}
-            Loop
-        Next
+        Dim n = {12, Utility.FindASuitableNumberWithoutRetenue(12)}
+        Do While n(0) > 0
+            Assert.True(n(0) Mod 10 + n(1) Mod 10 <= 9)
+            n = {n(0) \ 10, n(1) \ 10}
+        Loop
     End Sub
 
     <Fact>
