@@ -191,7 +191,7 @@ Partial Public Class Frm_Main
     Private Sub AProposToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AProposToolStripMenuItem.Click
         Frm_About.ShowDialog()
     End Sub
-    Private Sub TablesToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles TablesToolStripMenuItem2.Click
+    Private Sub TablesXToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TablesXToolStripMenuItem.Click
         Dialog1.ShowDialog()
     End Sub
     Private Sub FormaterReponse(sender As Object, e As CancelEventArgs)

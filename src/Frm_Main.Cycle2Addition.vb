@@ -278,7 +278,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(min, max, True, "+", 100, 100, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem8.Click
+    Private Sub C2ca04aToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04aToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -292,7 +292,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(1, 10, True, "+", 1, 1, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem9.Click
+    Private Sub C2ca04bToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04bToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -306,7 +306,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(1, 10, True, "+", 2, 2, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem10_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem10.Click
+    Private Sub C2ca04cToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04cToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -320,7 +320,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(1, 10, True, "+", 3, 3, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem11.Click
+    Private Sub C2ca04dToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04dToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -334,7 +334,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(1, 10, True, "+", 4, 4, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem12.Click
+    Private Sub C2ca04eToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04eToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -348,7 +348,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(1, 10, True, "+", 5, 5, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem13_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem13.Click
+    Private Sub C2ca04fToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04fToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -362,7 +362,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(1, 10, True, "+", 6, 6, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem14_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem14.Click
+    Private Sub C2ca04gToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04gToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -376,7 +376,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(1, 10, True, "+", 7, 7, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem15_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem15.Click
+    Private Sub C2ca04hToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04hToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -390,7 +390,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(1, 10, True, "+", 8, 8, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem16_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem16.Click
+    Private Sub C2ca04iToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04iToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -404,7 +404,7 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(1, 10, True, "+", 9, 9, False, 1)
     End Sub
 
-    Private Sub ToolStripMenuItem17_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem17.Click
+    Private Sub C2ca04jToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04jToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString

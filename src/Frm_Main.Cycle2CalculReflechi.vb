@@ -11,7 +11,7 @@ Partial Public Class Frm_Main
 
 #Region "Evènements"
 
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub C2cr02eToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr02eToolStripMenuItem.Click
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -59,7 +59,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem46_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem46.Click
+    Private Sub C2cr02fToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr02fToolStripMenuItem.Click
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -107,7 +107,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub C2cr02gToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr02gToolStripMenuItem.Click
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -205,7 +205,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem70_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem70.Click
+    Private Sub C2cr03cToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr03cToolStripMenuItem.Click
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -264,7 +264,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem71_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem71.Click
+    Private Sub C2cr03dToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr03dToolStripMenuItem.Click
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -407,7 +407,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem20_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem20.Click
+    Private Sub C2cr05aToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr05aToolStripMenuItem.Click
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -450,7 +450,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem25_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem25.Click
+    Private Sub C2cr05bToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr05bToolStripMenuItem.Click
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -509,7 +509,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem26_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem26.Click
+    Private Sub C2cr05cToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr05cToolStripMenuItem.Click
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString

@@ -4,7 +4,7 @@ Partial Public Class Frm_Main
 #Region "Menus"
 
 #Region "Calculer des compléments Personnes"
-    Private Sub ToolStripMenuItem68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem68.Click
+    Private Sub C2ca09dToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ca09dToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -89,7 +89,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click
+    Private Sub C2ca09fToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ca09fToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -135,7 +135,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem42.Click
+    Private Sub C2ca09gToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ca09gToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -599,7 +599,7 @@ Partial Public Class Frm_Main
 #End Region
 
 #Region "Additionner et retrancher des dizaines entières"
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub C2cr02aToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2cr02aToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -646,7 +646,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub C2cr02bToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2cr02bToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -700,7 +700,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub C2cr02cToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2cr02cToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -745,7 +745,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+    Private Sub C2cr02dToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2cr02dToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString

@@ -9,7 +9,7 @@ Partial Public Class Frm_Main
     ''' Builds C2ca06d with fixed bounds 0 and 10: ten questions "left = right + ?" where the answer
     ''' is the missing addend.
     ''' </summary>
-    Private Sub ToolStripMenuItem69_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem69.Click
+    Private Sub C2ca06dToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca06dToolStripMenuItem.Click
 
         ' DirectCast throws InvalidCastException if the sender is not a ToolStripItem. The Handles
         ' clause ties this handler to one menu item.
@@ -603,7 +603,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Builds C2ca05c with fixed ranges: the units cancel, as in 27 - 7.
     ''' </summary>
-    Private Sub ToolStripMenuItem21_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem21.Click
+    Private Sub C2ca05cToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca05cToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
@@ -661,7 +661,7 @@ Partial Public Class Frm_Main
     ''' Builds C2ca05d with fixed ranges: a two-digit number taken from hundreds plus itself, as in
     ''' 237 - 37.
     ''' </summary>
-    Private Sub ToolStripMenuItem23_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem23.Click
+    Private Sub C2ca05dToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca05dToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
@@ -717,7 +717,7 @@ Partial Public Class Frm_Main
     ''' Builds C2ca06e: the difference of two multiples of ten, larger first after the comparison
     ''' below.
     ''' </summary>
-    Private Sub ToolStripMenuItem22_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem22.Click
+    Private Sub C2ca06eToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca06eToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
@@ -775,7 +775,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Builds C2ca06f: the difference of two multiples of a hundred, printed with digit grouping.
     ''' </summary>
-    Private Sub ToolStripMenuItem24_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem24.Click
+    Private Sub C2ca06fToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca06fToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
@@ -977,7 +977,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Builds C2ca09c, complements to 100 from whole tens, e.g. 30 + ? = 100.
     ''' </summary>
-    Private Sub ToolStripMenuItem47_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem47.Click
+    Private Sub C2ca09cToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca09cToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 

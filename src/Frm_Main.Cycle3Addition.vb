@@ -55,12 +55,12 @@ Partial Public Class Frm_Main
 
 	End Sub
 
-	Private Sub TablesToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles TablesToolStripMenuItem3.Click
+	Private Sub TablesPlusToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TablesPlusToolStripMenuItem.Click
 		Dialog1.ShowDialog
 
 	End Sub
 	
-	Private Sub TablesToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles TablesToolStripMenuItem1.Click
+	Private Sub C3ca01aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca01aToolStripMenuItem.Click
 	'C3ca01a
 
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
@@ -83,7 +83,7 @@ Partial Public Class Frm_Main
 	End Sub
 
 
-	Private Sub ToolStripMenuItem29_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem29.Click
+	Private Sub C3ca02aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02aToolStripMenuItem.Click
 	'C3ca02a
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -125,7 +125,7 @@ Partial Public Class Frm_Main
 		ExtendedTextbox1.focus()
 
 	End Sub
-	Private Sub ToolStripMenuItem30_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem30.Click
+	Private Sub C3ca02bToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02bToolStripMenuItem.Click
 	'C3ca02b
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -166,7 +166,7 @@ Partial Public Class Frm_Main
 		ExtendedTextbox1.focus()
 
 	End Sub
-	Private Sub ToolStripMenuItem31_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem31.Click
+	Private Sub C3ca02cToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02cToolStripMenuItem.Click
 	'C3ca02c
 
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
@@ -213,7 +213,7 @@ Partial Public Class Frm_Main
 		ExtendedTextbox1.focus()
 
 	End Sub
-	Private Sub ToolStripMenuItem35_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem35.Click
+	Private Sub C3ca03aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca03aToolStripMenuItem.Click
 	'C3ca03a
 
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
@@ -254,7 +254,7 @@ Partial Public Class Frm_Main
 		ExtendedTextbox1.focus()
 
 	End Sub
-	Private Sub ToolStripMenuItem36_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem36.Click
+	Private Sub C3ca03bToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca03bToolStripMenuItem.Click
 	'C3ca03b
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -296,7 +296,7 @@ Partial Public Class Frm_Main
 
 	End Sub
 	
-	Private Sub ToolStripMenuItem39_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem39.Click
+	Private Sub C3ca04aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04aToolStripMenuItem.Click
 	'C3ca04a
 
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
@@ -350,7 +350,7 @@ Partial Public Class Frm_Main
 		ExtendedTextbox1.focus()
 
 	End Sub
-	Private Sub NToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NToolStripMenuItem.Click
+	Private Sub C3ca04bToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04bToolStripMenuItem.Click
 	'C3ca04b
 
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
@@ -401,7 +401,7 @@ Partial Public Class Frm_Main
 		ExtendedTextbox1.focus()
 
 	End Sub
-	Private Sub NToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles NToolStripMenuItem1.Click
+	Private Sub C3ca04cToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04cToolStripMenuItem.Click
 	'C3ca04c
 	
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
@@ -453,7 +453,7 @@ Partial Public Class Frm_Main
 		ExtendedTextbox1.focus()
 
 	End Sub
-	Private Sub NToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles NToolStripMenuItem2.Click
+	Private Sub C3ca04dToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04dToolStripMenuItem.Click
 	'C3ca04d
 
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
@@ -503,7 +503,7 @@ Partial Public Class Frm_Main
 		ExtendedTextbox1.focus()
 
 	End Sub
-	Private Sub NToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles NToolStripMenuItem3.Click
+	Private Sub C3ca04eToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04eToolStripMenuItem.Click
 	'C3ca04e
 
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
@@ -532,7 +532,7 @@ Partial Public Class Frm_Main
 		CalculerPairQuestionReponse(0, 9, true, "+", min, max , true, 1)
 
 	End Sub
-	Private Sub NToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles NToolStripMenuItem4.Click
+	Private Sub C3ca04fToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04fToolStripMenuItem.Click
 	'C3ca04f
 		
 		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)

@@ -4,7 +4,7 @@ Imports System.Threading
 Partial Public Class Frm_Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub NToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles NToolStripMenuItem5.Click
+    Private Sub C3ca04gToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca04gToolStripMenuItem.Click
         ' Menu Addition - Ajouter un nombre entier (inférieur à dix) de centaines à un nombre quelconque, dans des cas avec retenue.
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -71,7 +71,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub NToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles NToolStripMenuItem6.Click
+    Private Sub C3ca04hToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca04hToolStripMenuItem.Click
         ' Menu Addition - Ajouter un nombre entier (inférieur à dix) de milliers à un nombre quelconque, dans des cas avec retenue.
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -260,7 +260,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem44_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem44.Click
+    Private Sub C3ca08aToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca08aToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -321,7 +321,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem45_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem45.Click
+    Private Sub C3ca08bToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca08bToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -384,7 +384,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem48_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem48.Click
+    Private Sub C3ca09ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca09ToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -446,7 +446,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem49_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem49.Click
+    Private Sub C3ca10ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca10ToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -505,7 +505,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem50_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem50.Click
+    Private Sub C3ca11ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca11ToolStripMenuItem.Click
         sMenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString

@@ -255,7 +255,7 @@ Partial Public Class Frm_Main
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem67_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem67.Click
+    Private Sub C3cr05ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles C3cr05ToolStripMenuItem.Click
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 

@@ -9,7 +9,7 @@ Partial Public Class Frm_Main
 
 #Region "Menu Comparer Ordonner"
 
-		Private Sub ToolStripMenuItem18_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem18.Click
+		Private Sub C3ca02gToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02gToolStripMenuItem.Click
 
 			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
@@ -70,7 +70,7 @@ Partial Public Class Frm_Main
 
 #Region "Menu Comparer Ordonner"
 
-		Private Sub ToolStripMenuItem72_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem72.Click
+		Private Sub C3ca02hToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02hToolStripMenuItem.Click
 
 			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
@@ -123,7 +123,7 @@ Partial Public Class Frm_Main
 
 #Region "Menu Comparer Ordonner"
 
-		Private Sub ToolStripMenuItem73_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem73.Click
+		Private Sub C3ca02iToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02iToolStripMenuItem.Click
 
 			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
@@ -283,7 +283,7 @@ Partial Public Class Frm_Main
 
 #Region "Menu Comparer Ordonner"
 
-		Private Sub ToolStripMenuItem43_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem43.Click
+		Private Sub C3ca05ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca05ToolStripMenuItem.Click
 
 			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
@@ -335,7 +335,7 @@ Partial Public Class Frm_Main
 
 #Region "Menu Comparer Ordonner"
 
-		Private Sub ToolStripMenuItem40_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem40.Click
+		Private Sub C3ca06aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca06aToolStripMenuItem.Click
 
 			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
@@ -390,7 +390,7 @@ Partial Public Class Frm_Main
 
 #Region "Menu Comparer Ordonner"
 
-		Private Sub ToolStripMenuItem41_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem41.Click
+		Private Sub C3ca06bToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca06bToolStripMenuItem.Click
 
 			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse

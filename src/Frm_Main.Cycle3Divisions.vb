@@ -156,7 +156,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem59_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem59.Click
+    Private Sub C3ca18dToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca18dToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -230,7 +230,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem60_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem60.Click
+    Private Sub C3ca18eToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca18eToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -292,7 +292,7 @@ Partial Public Class Frm_Main
     End Sub
 
 
-    Private Sub ToolStripMenuItem61_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem61.Click
+    Private Sub C3ca18fToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca18fToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -356,7 +356,7 @@ Partial Public Class Frm_Main
     '#################################################################
     'Opérations posées et calcul mental 
     '#################################################################
-    Private Sub ToolStripMenuItem62_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem62.Click
+    Private Sub C3cr01aToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr01aToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -412,7 +412,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem63_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem63.Click
+    Private Sub C3cr01bToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr01bToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -464,7 +464,7 @@ Partial Public Class Frm_Main
     End Sub
 
 
-    Private Sub ToolStripMenuItem64_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem64.Click
+    Private Sub C3cr02aToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr02aToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -513,7 +513,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem65_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem65.Click
+    Private Sub C3cr02bToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr02bToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
@@ -595,7 +595,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub ToolStripMenuItem66_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem66.Click
+    Private Sub C3cr02cToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr02cToolStripMenuItem.Click
 
         sMenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click

@@ -357,7 +357,7 @@ Partial Public Class Frm_Main
     ' Quotients
     '***********************************************************************************
 
-    Private Sub ToolStripMenuItem51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem51.Click
+    Private Sub C3ca15dToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca15dToolStripMenuItem.Click
         sMenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
@@ -396,7 +396,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Division of integers by 100, answered with two decimal places.
     ''' </summary>
-    Private Sub ToolStripMenuItem52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem52.Click
+    Private Sub C3ca15eToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca15eToolStripMenuItem.Click
         sMenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
@@ -432,7 +432,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Division of integers by 1 000, answered with three decimal places.
     ''' </summary>
-    Private Sub ToolStripMenuItem53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem53.Click
+    Private Sub C3ca15fToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca15fToolStripMenuItem.Click
         sMenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
@@ -468,7 +468,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Quotients like 120 ÷ 4, whose answer is always a multiple of 10.
     ''' </summary>
-    Private Sub ToolStripMenuItem54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem54.Click
+    Private Sub C3ca16dToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16dToolStripMenuItem.Click
         sMenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
@@ -532,7 +532,7 @@ Partial Public Class Frm_Main
     ''' Quotients like 120 ÷ 30. Dividend and divisor both carry the factor 10, so the answer is the
     ''' random factor.
     ''' </summary>
-    Private Sub ToolStripMenuItem55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem55.Click
+    Private Sub C3ca16eToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16eToolStripMenuItem.Click
         sMenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
@@ -594,7 +594,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Quotients like 3 200 ÷ 8, with a dividend of at least 1 000 and a whole-number answer.
     ''' </summary>
-    Private Sub ToolStripMenuItem56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem56.Click
+    Private Sub C3ca16fToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16fToolStripMenuItem.Click
         sMenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
@@ -661,7 +661,7 @@ Partial Public Class Frm_Main
     ''' Quotients like 3 200 ÷ 400. The dividends are built as in the previous drill and the divisor
     ''' is scaled by 100.
     ''' </summary>
-    Private Sub ToolStripMenuItem57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem57.Click
+    Private Sub C3ca16gToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16gToolStripMenuItem.Click
         sMenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
@@ -727,7 +727,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Quotients like 600 ÷ 20, where the answer is ten times the random factor.
     ''' </summary>
-    Private Sub ToolStripMenuItem58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem58.Click
+    Private Sub C3ca16hToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16hToolStripMenuItem.Click
         sMenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)

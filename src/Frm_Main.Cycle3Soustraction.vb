@@ -59,7 +59,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem37_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem37.Click
+    Private Sub C3ca03cToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca03cToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -96,7 +96,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem38_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem38.Click
+    Private Sub C3ca03dToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca03dToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -133,7 +133,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
 
-    Private Sub NToolStripMenuItem7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NToolStripMenuItem7.Click
+    Private Sub C3ca04iToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca04iToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -175,7 +175,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub NToolStripMenuItem8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NToolStripMenuItem8.Click
+    Private Sub C3ca04jToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca04jToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -212,7 +212,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub NToolStripMenuItem9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NToolStripMenuItem9.Click
+    Private Sub C3ca04kToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca04kToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -249,7 +249,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
         ExtendedTextbox1.Focus()
     End Sub
 
-    Private Sub NToolStripMenuItem10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NToolStripMenuItem10.Click
+    Private Sub C3ca04lToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca04lToolStripMenuItem.Click
         sMenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
@@ -435,7 +435,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
     '===================================== Evaluer un CP du type 3 + ? = 7 ======================================
-    Private Sub ToolStripMenuItem33_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click
+    Private Sub C3ca01bToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca01bToolStripMenuItem.Click
         ' The clicked item is kept so that Menu_Click can rebuild questions of this same type when
         ' ButtonGenerer is pressed.
         sMenuClique = CType(sender, ToolStripItem)

@@ -25,22 +25,22 @@ Partial Class Frm_Main
         Me.Ajouter10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Ajouter100ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TablesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem13 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem14 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem15 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem16 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem17 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04eToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04fToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04gToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04hToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04iToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca04jToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CalculerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Calculer20037ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Calculer2050ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Calculer200500ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AB10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem69 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca06dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SoustractionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RetrancherUnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Retrancher2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -52,21 +52,21 @@ Partial Class Frm_Main
         Me.ÀUnNombreToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Retrancher10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Retrancher100ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem21 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem23 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem22 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem24 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca05cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca05dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca06eToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca06fToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Décomposer10Avec5ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Décomposer20Avec10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ComplementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ComplémentsÀ10ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ComplémentsÀ20ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ComplémentsÀ100ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem47 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem68 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca09cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca09dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DizaineSupérieureToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem19 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem42 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca09fToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2ca09gToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.De50À70IlYAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MultiplicationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Double10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -81,24 +81,24 @@ Partial Class Frm_Main
         Me.Ajouter5À236ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Enlever7à98ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Enlever5à236ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem46 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr02aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr02bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr02cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr02dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr02eToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr02fToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr02gToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AdditionsSansRetenuesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AddtionsAvecRetenuesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SoustractionSansRetenueToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem70 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem71 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr03cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr03dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EcartsEntre2Nombres100ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EcartsEntre2Nombres1000ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MariagesDeNombresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem20 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem25 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem26 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr05aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr05bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C2cr05cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Doubles50ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Moitiés100ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NombresPairsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -107,57 +107,57 @@ Partial Class Frm_Main
         Me.Cycle3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CalculAutomatiséToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.AdditionToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TablesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem29 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem30 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem31 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem35 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem36 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca01aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca02aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca02bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca02cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca03aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca03bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AdditionsSansRetenueToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem39 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AdditionsAvecRetenuesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04eToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04fToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04gToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04hToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MultiplesDe25ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MultiplesDe250ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem44 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem45 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem48 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem49 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem50 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca08aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca08bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca09ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca11ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SoustractionToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Retrancher10ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Retrancher100ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Retrancher1000ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem37 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem38 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca03cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca03dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SoustractionsSansRetenueToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04iToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04jToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04kToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca04lToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SoustractionsAvecRetenuesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.N7ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.N70ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.N700ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.N7000ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ComplémentsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem33 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem18 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem72 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem73 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem43 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem40 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem41 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca01bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca02gToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca02hToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca02iToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca05ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca06aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca06bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.À270ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.À2037ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MultiplicationsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TablesToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TablesXToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.X8ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.nx10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.nx100ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -170,30 +170,30 @@ Partial Class Frm_Main
         Me.X1000ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.X1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DivisionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem51 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem52 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem53 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem54 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem55 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem56 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem57 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem58 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca15dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca15eToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca15fToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca16dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca16eToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca16fToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca16gToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca16hToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NbresRepèresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem59 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem60 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem61 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca18dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca18eToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3ca18fToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CalculRéfléchiToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem62 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem63 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3cr01aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3cr01bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MariagesDeNombresToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem64 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem65 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem66 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3cr02aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3cr02bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3cr02cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SommeDentiersÀ2ChiffresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DifférenceDentiersÀ2ChiffresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SommeDeDécimauxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DifférenceDeDécimauxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem67 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.C3cr05ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Double100ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Moitié100ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuadrupleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -206,7 +206,7 @@ Partial Class Frm_Main
         Me.DiviserPar50ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MultiplierPar1112ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GrilleDeCompétencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AideToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AProposToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -230,7 +230,7 @@ Partial Class Frm_Main
         Me.CheckBoxMixTables = New System.Windows.Forms.CheckBox()
         Me.LabelScore = New System.Windows.Forms.Label()
         Me.ButtonVerifier = New System.Windows.Forms.Button()
-        Me.TablesToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TablesPlusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExtendedTextboxMax = New CalculMental.ExtendedTextbox()
         Me.ExtendedTextboxMin = New CalculMental.ExtendedTextbox()
         Me.ExtendedTextbox10 = New CalculMental.ExtendedTextbox()
@@ -252,7 +252,7 @@ Partial Class Frm_Main
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FichierToolStripMenuItem, Me.Cycle2ToolStripMenuItem, Me.Cycle3ToolStripMenuItem, Me.ToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FichierToolStripMenuItem, Me.Cycle2ToolStripMenuItem, Me.Cycle3ToolStripMenuItem, Me.AideToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(670, 24)
@@ -295,7 +295,7 @@ Partial Class Frm_Main
         '
         'AdditionToolStripMenuItem
         '
-        Me.AdditionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Ajouter1ToolStripMenuItem, Me.Ajouter2ToolStripMenuItem, Me.Ajouter5ToolStripMenuItem, Me.Ajouter10ToolStripMenuItem, Me.Ajouter100ToolStripMenuItem, Me.TablesToolStripMenuItem, Me.CalculerToolStripMenuItem, Me.Calculer20037ToolStripMenuItem, Me.Calculer2050ToolStripMenuItem, Me.Calculer200500ToolStripMenuItem, Me.AB10ToolStripMenuItem, Me.ToolStripMenuItem69})
+        Me.AdditionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Ajouter1ToolStripMenuItem, Me.Ajouter2ToolStripMenuItem, Me.Ajouter5ToolStripMenuItem, Me.Ajouter10ToolStripMenuItem, Me.Ajouter100ToolStripMenuItem, Me.TablesToolStripMenuItem, Me.CalculerToolStripMenuItem, Me.Calculer20037ToolStripMenuItem, Me.Calculer2050ToolStripMenuItem, Me.Calculer200500ToolStripMenuItem, Me.AB10ToolStripMenuItem, Me.C2ca06dToolStripMenuItem})
         Me.AdditionToolStripMenuItem.Name = "AdditionToolStripMenuItem"
         Me.AdditionToolStripMenuItem.Size = New System.Drawing.Size(149, 22)
         Me.AdditionToolStripMenuItem.Text = "Addition"
@@ -364,70 +364,70 @@ Partial Class Frm_Main
         '
         'TablesToolStripMenuItem
         '
-        Me.TablesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.ToolStripMenuItem10, Me.ToolStripMenuItem11, Me.ToolStripMenuItem12, Me.ToolStripMenuItem13, Me.ToolStripMenuItem14, Me.ToolStripMenuItem15, Me.ToolStripMenuItem16, Me.ToolStripMenuItem17})
+        Me.TablesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2ca04aToolStripMenuItem, Me.C2ca04bToolStripMenuItem, Me.C2ca04cToolStripMenuItem, Me.C2ca04dToolStripMenuItem, Me.C2ca04eToolStripMenuItem, Me.C2ca04fToolStripMenuItem, Me.C2ca04gToolStripMenuItem, Me.C2ca04hToolStripMenuItem, Me.C2ca04iToolStripMenuItem, Me.C2ca04jToolStripMenuItem})
         Me.TablesToolStripMenuItem.Name = "TablesToolStripMenuItem"
         Me.TablesToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
         Me.TablesToolStripMenuItem.Text = "Tables +"
         '
-        'ToolStripMenuItem8
+        'C2ca04aToolStripMenuItem
         '
-        Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
-        Me.ToolStripMenuItem8.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem8.Text = "+ 1"
+        Me.C2ca04aToolStripMenuItem.Name = "C2ca04aToolStripMenuItem"
+        Me.C2ca04aToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04aToolStripMenuItem.Text = "+ 1"
         '
-        'ToolStripMenuItem9
+        'C2ca04bToolStripMenuItem
         '
-        Me.ToolStripMenuItem9.Name = "ToolStripMenuItem9"
-        Me.ToolStripMenuItem9.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem9.Text = "+ 2"
+        Me.C2ca04bToolStripMenuItem.Name = "C2ca04bToolStripMenuItem"
+        Me.C2ca04bToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04bToolStripMenuItem.Text = "+ 2"
         '
-        'ToolStripMenuItem10
+        'C2ca04cToolStripMenuItem
         '
-        Me.ToolStripMenuItem10.Name = "ToolStripMenuItem10"
-        Me.ToolStripMenuItem10.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem10.Text = "+ 3"
+        Me.C2ca04cToolStripMenuItem.Name = "C2ca04cToolStripMenuItem"
+        Me.C2ca04cToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04cToolStripMenuItem.Text = "+ 3"
         '
-        'ToolStripMenuItem11
+        'C2ca04dToolStripMenuItem
         '
-        Me.ToolStripMenuItem11.Name = "ToolStripMenuItem11"
-        Me.ToolStripMenuItem11.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem11.Text = "+ 4"
+        Me.C2ca04dToolStripMenuItem.Name = "C2ca04dToolStripMenuItem"
+        Me.C2ca04dToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04dToolStripMenuItem.Text = "+ 4"
         '
-        'ToolStripMenuItem12
+        'C2ca04eToolStripMenuItem
         '
-        Me.ToolStripMenuItem12.Name = "ToolStripMenuItem12"
-        Me.ToolStripMenuItem12.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem12.Text = "+ 5"
+        Me.C2ca04eToolStripMenuItem.Name = "C2ca04eToolStripMenuItem"
+        Me.C2ca04eToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04eToolStripMenuItem.Text = "+ 5"
         '
-        'ToolStripMenuItem13
+        'C2ca04fToolStripMenuItem
         '
-        Me.ToolStripMenuItem13.Name = "ToolStripMenuItem13"
-        Me.ToolStripMenuItem13.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem13.Text = "+ 6"
+        Me.C2ca04fToolStripMenuItem.Name = "C2ca04fToolStripMenuItem"
+        Me.C2ca04fToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04fToolStripMenuItem.Text = "+ 6"
         '
-        'ToolStripMenuItem14
+        'C2ca04gToolStripMenuItem
         '
-        Me.ToolStripMenuItem14.Name = "ToolStripMenuItem14"
-        Me.ToolStripMenuItem14.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem14.Text = "+ 7"
+        Me.C2ca04gToolStripMenuItem.Name = "C2ca04gToolStripMenuItem"
+        Me.C2ca04gToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04gToolStripMenuItem.Text = "+ 7"
         '
-        'ToolStripMenuItem15
+        'C2ca04hToolStripMenuItem
         '
-        Me.ToolStripMenuItem15.Name = "ToolStripMenuItem15"
-        Me.ToolStripMenuItem15.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem15.Text = "+ 8"
+        Me.C2ca04hToolStripMenuItem.Name = "C2ca04hToolStripMenuItem"
+        Me.C2ca04hToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04hToolStripMenuItem.Text = "+ 8"
         '
-        'ToolStripMenuItem16
+        'C2ca04iToolStripMenuItem
         '
-        Me.ToolStripMenuItem16.Name = "ToolStripMenuItem16"
-        Me.ToolStripMenuItem16.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem16.Text = "+ 9"
+        Me.C2ca04iToolStripMenuItem.Name = "C2ca04iToolStripMenuItem"
+        Me.C2ca04iToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04iToolStripMenuItem.Text = "+ 9"
         '
-        'ToolStripMenuItem17
+        'C2ca04jToolStripMenuItem
         '
-        Me.ToolStripMenuItem17.Name = "ToolStripMenuItem17"
-        Me.ToolStripMenuItem17.Size = New System.Drawing.Size(97, 22)
-        Me.ToolStripMenuItem17.Text = "+ 10"
+        Me.C2ca04jToolStripMenuItem.Name = "C2ca04jToolStripMenuItem"
+        Me.C2ca04jToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
+        Me.C2ca04jToolStripMenuItem.Text = "+ 10"
         '
         'CalculerToolStripMenuItem
         '
@@ -459,15 +459,15 @@ Partial Class Frm_Main
         Me.AB10ToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
         Me.AB10ToolStripMenuItem.Text = "a + b < 10"
         '
-        'ToolStripMenuItem69
+        'C2ca06dToolStripMenuItem
         '
-        Me.ToolStripMenuItem69.Name = "ToolStripMenuItem69"
-        Me.ToolStripMenuItem69.Size = New System.Drawing.Size(170, 22)
-        Me.ToolStripMenuItem69.Text = "9 = 6 + ?"
+        Me.C2ca06dToolStripMenuItem.Name = "C2ca06dToolStripMenuItem"
+        Me.C2ca06dToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.C2ca06dToolStripMenuItem.Text = "9 = 6 + ?"
         '
         'SoustractionToolStripMenuItem
         '
-        Me.SoustractionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RetrancherUnToolStripMenuItem, Me.Retrancher2ToolStripMenuItem, Me.Retrancher5ToolStripMenuItem, Me.Retrancher10ToolStripMenuItem, Me.Retrancher100ToolStripMenuItem, Me.ToolStripMenuItem21, Me.ToolStripMenuItem23, Me.ToolStripMenuItem22, Me.ToolStripMenuItem24, Me.Décomposer10Avec5ToolStripMenuItem, Me.Décomposer20Avec10ToolStripMenuItem})
+        Me.SoustractionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RetrancherUnToolStripMenuItem, Me.Retrancher2ToolStripMenuItem, Me.Retrancher5ToolStripMenuItem, Me.Retrancher10ToolStripMenuItem, Me.Retrancher100ToolStripMenuItem, Me.C2ca05cToolStripMenuItem, Me.C2ca05dToolStripMenuItem, Me.C2ca06eToolStripMenuItem, Me.C2ca06fToolStripMenuItem, Me.Décomposer10Avec5ToolStripMenuItem, Me.Décomposer20Avec10ToolStripMenuItem})
         Me.SoustractionToolStripMenuItem.Name = "SoustractionToolStripMenuItem"
         Me.SoustractionToolStripMenuItem.Size = New System.Drawing.Size(149, 22)
         Me.SoustractionToolStripMenuItem.Text = "Soustraction"
@@ -534,29 +534,29 @@ Partial Class Frm_Main
         Me.Retrancher100ToolStripMenuItem.Size = New System.Drawing.Size(209, 22)
         Me.Retrancher100ToolStripMenuItem.Text = "Retrancher 100"
         '
-        'ToolStripMenuItem21
+        'C2ca05cToolStripMenuItem
         '
-        Me.ToolStripMenuItem21.Name = "ToolStripMenuItem21"
-        Me.ToolStripMenuItem21.Size = New System.Drawing.Size(209, 22)
-        Me.ToolStripMenuItem21.Text = "27 - 7"
+        Me.C2ca05cToolStripMenuItem.Name = "C2ca05cToolStripMenuItem"
+        Me.C2ca05cToolStripMenuItem.Size = New System.Drawing.Size(209, 22)
+        Me.C2ca05cToolStripMenuItem.Text = "27 - 7"
         '
-        'ToolStripMenuItem23
+        'C2ca05dToolStripMenuItem
         '
-        Me.ToolStripMenuItem23.Name = "ToolStripMenuItem23"
-        Me.ToolStripMenuItem23.Size = New System.Drawing.Size(209, 22)
-        Me.ToolStripMenuItem23.Text = "237 - 37"
+        Me.C2ca05dToolStripMenuItem.Name = "C2ca05dToolStripMenuItem"
+        Me.C2ca05dToolStripMenuItem.Size = New System.Drawing.Size(209, 22)
+        Me.C2ca05dToolStripMenuItem.Text = "237 - 37"
         '
-        'ToolStripMenuItem22
+        'C2ca06eToolStripMenuItem
         '
-        Me.ToolStripMenuItem22.Name = "ToolStripMenuItem22"
-        Me.ToolStripMenuItem22.Size = New System.Drawing.Size(209, 22)
-        Me.ToolStripMenuItem22.Text = "80 - 50"
+        Me.C2ca06eToolStripMenuItem.Name = "C2ca06eToolStripMenuItem"
+        Me.C2ca06eToolStripMenuItem.Size = New System.Drawing.Size(209, 22)
+        Me.C2ca06eToolStripMenuItem.Text = "80 - 50"
         '
-        'ToolStripMenuItem24
+        'C2ca06fToolStripMenuItem
         '
-        Me.ToolStripMenuItem24.Name = "ToolStripMenuItem24"
-        Me.ToolStripMenuItem24.Size = New System.Drawing.Size(209, 22)
-        Me.ToolStripMenuItem24.Text = "800 - 500"
+        Me.C2ca06fToolStripMenuItem.Name = "C2ca06fToolStripMenuItem"
+        Me.C2ca06fToolStripMenuItem.Size = New System.Drawing.Size(209, 22)
+        Me.C2ca06fToolStripMenuItem.Text = "800 - 500"
         '
         'Décomposer10Avec5ToolStripMenuItem
         '
@@ -572,7 +572,7 @@ Partial Class Frm_Main
         '
         'ComplementToolStripMenuItem
         '
-        Me.ComplementToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ComplémentsÀ10ToolStripMenuItem1, Me.ComplémentsÀ20ToolStripMenuItem1, Me.ComplémentsÀ100ToolStripMenuItem1, Me.DizaineSupérieureToolStripMenuItem, Me.ToolStripMenuItem19, Me.ToolStripMenuItem42, Me.De50À70IlYAToolStripMenuItem})
+        Me.ComplementToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ComplémentsÀ10ToolStripMenuItem1, Me.ComplémentsÀ20ToolStripMenuItem1, Me.ComplémentsÀ100ToolStripMenuItem1, Me.DizaineSupérieureToolStripMenuItem, Me.C2ca09fToolStripMenuItem, Me.C2ca09gToolStripMenuItem, Me.De50À70IlYAToolStripMenuItem})
         Me.ComplementToolStripMenuItem.Name = "ComplementToolStripMenuItem"
         Me.ComplementToolStripMenuItem.Size = New System.Drawing.Size(149, 22)
         Me.ComplementToolStripMenuItem.Text = "Compléments"
@@ -591,22 +591,22 @@ Partial Class Frm_Main
         '
         'ComplémentsÀ100ToolStripMenuItem1
         '
-        Me.ComplémentsÀ100ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem47, Me.ToolStripMenuItem68})
+        Me.ComplémentsÀ100ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2ca09cToolStripMenuItem, Me.C2ca09dToolStripMenuItem})
         Me.ComplémentsÀ100ToolStripMenuItem1.Name = "ComplémentsÀ100ToolStripMenuItem1"
         Me.ComplémentsÀ100ToolStripMenuItem1.Size = New System.Drawing.Size(192, 22)
         Me.ComplémentsÀ100ToolStripMenuItem1.Text = "Compléments à 100"
         '
-        'ToolStripMenuItem47
+        'C2ca09cToolStripMenuItem
         '
-        Me.ToolStripMenuItem47.Name = "ToolStripMenuItem47"
-        Me.ToolStripMenuItem47.Size = New System.Drawing.Size(137, 22)
-        Me.ToolStripMenuItem47.Text = "30 + ? = 100"
+        Me.C2ca09cToolStripMenuItem.Name = "C2ca09cToolStripMenuItem"
+        Me.C2ca09cToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
+        Me.C2ca09cToolStripMenuItem.Text = "30 + ? = 100"
         '
-        'ToolStripMenuItem68
+        'C2ca09dToolStripMenuItem
         '
-        Me.ToolStripMenuItem68.Name = "ToolStripMenuItem68"
-        Me.ToolStripMenuItem68.Size = New System.Drawing.Size(137, 22)
-        Me.ToolStripMenuItem68.Text = "48 + ? = 100"
+        Me.C2ca09dToolStripMenuItem.Name = "C2ca09dToolStripMenuItem"
+        Me.C2ca09dToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
+        Me.C2ca09dToolStripMenuItem.Text = "48 + ? = 100"
         '
         'DizaineSupérieureToolStripMenuItem
         '
@@ -614,17 +614,17 @@ Partial Class Frm_Main
         Me.DizaineSupérieureToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
         Me.DizaineSupérieureToolStripMenuItem.Text = "À la dizaine supérieure"
         '
-        'ToolStripMenuItem19
+        'C2ca09fToolStripMenuItem
         '
-        Me.ToolStripMenuItem19.Name = "ToolStripMenuItem19"
-        Me.ToolStripMenuItem19.Size = New System.Drawing.Size(192, 22)
-        Me.ToolStripMenuItem19.Text = "20 + ? = 27"
+        Me.C2ca09fToolStripMenuItem.Name = "C2ca09fToolStripMenuItem"
+        Me.C2ca09fToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.C2ca09fToolStripMenuItem.Text = "20 + ? = 27"
         '
-        'ToolStripMenuItem42
+        'C2ca09gToolStripMenuItem
         '
-        Me.ToolStripMenuItem42.Name = "ToolStripMenuItem42"
-        Me.ToolStripMenuItem42.Size = New System.Drawing.Size(192, 22)
-        Me.ToolStripMenuItem42.Text = "200 + ? = 237"
+        Me.C2ca09gToolStripMenuItem.Name = "C2ca09gToolStripMenuItem"
+        Me.C2ca09gToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.C2ca09gToolStripMenuItem.Text = "200 + ? = 237"
         '
         'De50À70IlYAToolStripMenuItem
         '
@@ -684,7 +684,7 @@ Partial Class Frm_Main
         '
         'CalculRéfléchiToolStripMenuItem
         '
-        Me.CalculRéfléchiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Ajouter7À98ToolStripMenuItem, Me.Ajouter5À236ToolStripMenuItem, Me.Enlever7à98ToolStripMenuItem2, Me.Enlever5à236ToolStripMenuItem, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem2, Me.ToolStripMenuItem46, Me.ToolStripMenuItem7, Me.AdditionsSansRetenuesToolStripMenuItem, Me.AddtionsAvecRetenuesToolStripMenuItem, Me.SoustractionSansRetenueToolStripMenuItem, Me.EcartsEntre2Nombres100ToolStripMenuItem, Me.EcartsEntre2Nombres1000ToolStripMenuItem, Me.MariagesDeNombresToolStripMenuItem, Me.Doubles50ToolStripMenuItem, Me.Moitiés100ToolStripMenuItem})
+        Me.CalculRéfléchiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Ajouter7À98ToolStripMenuItem, Me.Ajouter5À236ToolStripMenuItem, Me.Enlever7à98ToolStripMenuItem2, Me.Enlever5à236ToolStripMenuItem, Me.C2cr02aToolStripMenuItem, Me.C2cr02bToolStripMenuItem, Me.C2cr02cToolStripMenuItem, Me.C2cr02dToolStripMenuItem, Me.C2cr02eToolStripMenuItem, Me.C2cr02fToolStripMenuItem, Me.C2cr02gToolStripMenuItem, Me.AdditionsSansRetenuesToolStripMenuItem, Me.AddtionsAvecRetenuesToolStripMenuItem, Me.SoustractionSansRetenueToolStripMenuItem, Me.EcartsEntre2Nombres100ToolStripMenuItem, Me.EcartsEntre2Nombres1000ToolStripMenuItem, Me.MariagesDeNombresToolStripMenuItem, Me.Doubles50ToolStripMenuItem, Me.Moitiés100ToolStripMenuItem})
         Me.CalculRéfléchiToolStripMenuItem.Name = "CalculRéfléchiToolStripMenuItem"
         Me.CalculRéfléchiToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
         Me.CalculRéfléchiToolStripMenuItem.Text = "Calcul réfléchi"
@@ -713,47 +713,47 @@ Partial Class Frm_Main
         Me.Enlever5à236ToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
         Me.Enlever5à236ToolStripMenuItem.Text = "236 - 5"
         '
-        'ToolStripMenuItem3
+        'C2cr02aToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(235, 22)
-        Me.ToolStripMenuItem3.Text = "57 + 30"
+        Me.C2cr02aToolStripMenuItem.Name = "C2cr02aToolStripMenuItem"
+        Me.C2cr02aToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.C2cr02aToolStripMenuItem.Text = "57 + 30"
         '
-        'ToolStripMenuItem4
+        'C2cr02bToolStripMenuItem
         '
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(235, 22)
-        Me.ToolStripMenuItem4.Text = "57 - 30"
+        Me.C2cr02bToolStripMenuItem.Name = "C2cr02bToolStripMenuItem"
+        Me.C2cr02bToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.C2cr02bToolStripMenuItem.Text = "57 - 30"
         '
-        'ToolStripMenuItem5
+        'C2cr02cToolStripMenuItem
         '
-        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
-        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(235, 22)
-        Me.ToolStripMenuItem5.Text = "256 + 20"
+        Me.C2cr02cToolStripMenuItem.Name = "C2cr02cToolStripMenuItem"
+        Me.C2cr02cToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.C2cr02cToolStripMenuItem.Text = "256 + 20"
         '
-        'ToolStripMenuItem6
+        'C2cr02dToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(235, 22)
-        Me.ToolStripMenuItem6.Text = "256 - 20"
+        Me.C2cr02dToolStripMenuItem.Name = "C2cr02dToolStripMenuItem"
+        Me.C2cr02dToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.C2cr02dToolStripMenuItem.Text = "256 - 20"
         '
-        'ToolStripMenuItem2
+        'C2cr02eToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(235, 22)
-        Me.ToolStripMenuItem2.Text = "354 + 400"
+        Me.C2cr02eToolStripMenuItem.Name = "C2cr02eToolStripMenuItem"
+        Me.C2cr02eToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.C2cr02eToolStripMenuItem.Text = "354 + 400"
         '
-        'ToolStripMenuItem46
+        'C2cr02fToolStripMenuItem
         '
-        Me.ToolStripMenuItem46.Name = "ToolStripMenuItem46"
-        Me.ToolStripMenuItem46.Size = New System.Drawing.Size(235, 22)
-        Me.ToolStripMenuItem46.Text = "354 - 200"
+        Me.C2cr02fToolStripMenuItem.Name = "C2cr02fToolStripMenuItem"
+        Me.C2cr02fToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.C2cr02fToolStripMenuItem.Text = "354 - 200"
         '
-        'ToolStripMenuItem7
+        'C2cr02gToolStripMenuItem
         '
-        Me.ToolStripMenuItem7.Name = "ToolStripMenuItem7"
-        Me.ToolStripMenuItem7.Size = New System.Drawing.Size(235, 22)
-        Me.ToolStripMenuItem7.Text = "54 + 50"
+        Me.C2cr02gToolStripMenuItem.Name = "C2cr02gToolStripMenuItem"
+        Me.C2cr02gToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.C2cr02gToolStripMenuItem.Text = "54 + 50"
         '
         'AdditionsSansRetenuesToolStripMenuItem
         '
@@ -769,22 +769,22 @@ Partial Class Frm_Main
         '
         'SoustractionSansRetenueToolStripMenuItem
         '
-        Me.SoustractionSansRetenueToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem70, Me.ToolStripMenuItem71})
+        Me.SoustractionSansRetenueToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2cr03cToolStripMenuItem, Me.C2cr03dToolStripMenuItem})
         Me.SoustractionSansRetenueToolStripMenuItem.Name = "SoustractionSansRetenueToolStripMenuItem"
         Me.SoustractionSansRetenueToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
         Me.SoustractionSansRetenueToolStripMenuItem.Text = "Soustractions sans retenue"
         '
-        'ToolStripMenuItem70
+        'C2cr03cToolStripMenuItem
         '
-        Me.ToolStripMenuItem70.Name = "ToolStripMenuItem70"
-        Me.ToolStripMenuItem70.Size = New System.Drawing.Size(109, 22)
-        Me.ToolStripMenuItem70.Text = "47 - 23"
+        Me.C2cr03cToolStripMenuItem.Name = "C2cr03cToolStripMenuItem"
+        Me.C2cr03cToolStripMenuItem.Size = New System.Drawing.Size(109, 22)
+        Me.C2cr03cToolStripMenuItem.Text = "47 - 23"
         '
-        'ToolStripMenuItem71
+        'C2cr03dToolStripMenuItem
         '
-        Me.ToolStripMenuItem71.Name = "ToolStripMenuItem71"
-        Me.ToolStripMenuItem71.Size = New System.Drawing.Size(109, 22)
-        Me.ToolStripMenuItem71.Text = "54 - 24"
+        Me.C2cr03dToolStripMenuItem.Name = "C2cr03dToolStripMenuItem"
+        Me.C2cr03dToolStripMenuItem.Size = New System.Drawing.Size(109, 22)
+        Me.C2cr03dToolStripMenuItem.Text = "54 - 24"
         '
         'EcartsEntre2Nombres100ToolStripMenuItem
         '
@@ -800,28 +800,28 @@ Partial Class Frm_Main
         '
         'MariagesDeNombresToolStripMenuItem
         '
-        Me.MariagesDeNombresToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem20, Me.ToolStripMenuItem25, Me.ToolStripMenuItem26})
+        Me.MariagesDeNombresToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2cr05aToolStripMenuItem, Me.C2cr05bToolStripMenuItem, Me.C2cr05cToolStripMenuItem})
         Me.MariagesDeNombresToolStripMenuItem.Name = "MariagesDeNombresToolStripMenuItem"
         Me.MariagesDeNombresToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
         Me.MariagesDeNombresToolStripMenuItem.Text = "Mariages de nombres"
         '
-        'ToolStripMenuItem20
+        'C2cr05aToolStripMenuItem
         '
-        Me.ToolStripMenuItem20.Name = "ToolStripMenuItem20"
-        Me.ToolStripMenuItem20.Size = New System.Drawing.Size(164, 22)
-        Me.ToolStripMenuItem20.Text = "53 + 17"
+        Me.C2cr05aToolStripMenuItem.Name = "C2cr05aToolStripMenuItem"
+        Me.C2cr05aToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.C2cr05aToolStripMenuItem.Text = "53 + 17"
         '
-        'ToolStripMenuItem25
+        'C2cr05bToolStripMenuItem
         '
-        Me.ToolStripMenuItem25.Name = "ToolStripMenuItem25"
-        Me.ToolStripMenuItem25.Size = New System.Drawing.Size(164, 22)
-        Me.ToolStripMenuItem25.Text = "53 + 25 + 17"
+        Me.C2cr05bToolStripMenuItem.Name = "C2cr05bToolStripMenuItem"
+        Me.C2cr05bToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.C2cr05bToolStripMenuItem.Text = "53 + 25 + 17"
         '
-        'ToolStripMenuItem26
+        'C2cr05cToolStripMenuItem
         '
-        Me.ToolStripMenuItem26.Name = "ToolStripMenuItem26"
-        Me.ToolStripMenuItem26.Size = New System.Drawing.Size(164, 22)
-        Me.ToolStripMenuItem26.Text = "53 + 25 + 15 + 27"
+        Me.C2cr05cToolStripMenuItem.Name = "C2cr05cToolStripMenuItem"
+        Me.C2cr05cToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.C2cr05cToolStripMenuItem.Text = "53 + 25 + 15 + 27"
         '
         'Doubles50ToolStripMenuItem
         '
@@ -870,108 +870,108 @@ Partial Class Frm_Main
         '
         'AdditionToolStripMenuItem1
         '
-        Me.AdditionToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TablesToolStripMenuItem3, Me.TablesToolStripMenuItem1, Me.ToolStripMenuItem29, Me.ToolStripMenuItem30, Me.ToolStripMenuItem31, Me.ToolStripMenuItem35, Me.ToolStripMenuItem36, Me.AdditionsSansRetenueToolStripMenuItem, Me.AdditionsAvecRetenuesToolStripMenuItem, Me.MultiplesDe25ToolStripMenuItem, Me.MultiplesDe250ToolStripMenuItem, Me.ToolStripMenuItem44, Me.ToolStripMenuItem45, Me.ToolStripMenuItem48, Me.ToolStripMenuItem49, Me.ToolStripMenuItem50})
+        Me.AdditionToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TablesPlusToolStripMenuItem, Me.C3ca01aToolStripMenuItem, Me.C3ca02aToolStripMenuItem, Me.C3ca02bToolStripMenuItem, Me.C3ca02cToolStripMenuItem, Me.C3ca03aToolStripMenuItem, Me.C3ca03bToolStripMenuItem, Me.AdditionsSansRetenueToolStripMenuItem, Me.AdditionsAvecRetenuesToolStripMenuItem, Me.MultiplesDe25ToolStripMenuItem, Me.MultiplesDe250ToolStripMenuItem, Me.C3ca08aToolStripMenuItem, Me.C3ca08bToolStripMenuItem, Me.C3ca09ToolStripMenuItem, Me.C3ca10ToolStripMenuItem, Me.C3ca11ToolStripMenuItem})
         Me.AdditionToolStripMenuItem1.Name = "AdditionToolStripMenuItem1"
         Me.AdditionToolStripMenuItem1.Size = New System.Drawing.Size(153, 22)
         Me.AdditionToolStripMenuItem1.Text = "Addition"
         '
-        'TablesToolStripMenuItem1
+        'C3ca01aToolStripMenuItem
         '
-        Me.TablesToolStripMenuItem1.Name = "TablesToolStripMenuItem1"
-        Me.TablesToolStripMenuItem1.Size = New System.Drawing.Size(200, 22)
-        Me.TablesToolStripMenuItem1.Text = "7 + 4 = ?"
+        Me.C3ca01aToolStripMenuItem.Name = "C3ca01aToolStripMenuItem"
+        Me.C3ca01aToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca01aToolStripMenuItem.Text = "7 + 4 = ?"
         '
-        'ToolStripMenuItem29
+        'C3ca02aToolStripMenuItem
         '
-        Me.ToolStripMenuItem29.Name = "ToolStripMenuItem29"
-        Me.ToolStripMenuItem29.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem29.Text = "20 + 30"
+        Me.C3ca02aToolStripMenuItem.Name = "C3ca02aToolStripMenuItem"
+        Me.C3ca02aToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca02aToolStripMenuItem.Text = "20 + 30"
         '
-        'ToolStripMenuItem30
+        'C3ca02bToolStripMenuItem
         '
-        Me.ToolStripMenuItem30.Name = "ToolStripMenuItem30"
-        Me.ToolStripMenuItem30.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem30.Text = "200 + 300"
+        Me.C3ca02bToolStripMenuItem.Name = "C3ca02bToolStripMenuItem"
+        Me.C3ca02bToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca02bToolStripMenuItem.Text = "200 + 300"
         '
-        'ToolStripMenuItem31
+        'C3ca02cToolStripMenuItem
         '
-        Me.ToolStripMenuItem31.Name = "ToolStripMenuItem31"
-        Me.ToolStripMenuItem31.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem31.Text = "2 000 + 3 000"
+        Me.C3ca02cToolStripMenuItem.Name = "C3ca02cToolStripMenuItem"
+        Me.C3ca02cToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca02cToolStripMenuItem.Text = "2 000 + 3 000"
         '
-        'ToolStripMenuItem35
+        'C3ca03aToolStripMenuItem
         '
-        Me.ToolStripMenuItem35.Name = "ToolStripMenuItem35"
-        Me.ToolStripMenuItem35.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem35.Text = "200 + 70"
+        Me.C3ca03aToolStripMenuItem.Name = "C3ca03aToolStripMenuItem"
+        Me.C3ca03aToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca03aToolStripMenuItem.Text = "200 + 70"
         '
-        'ToolStripMenuItem36
+        'C3ca03bToolStripMenuItem
         '
-        Me.ToolStripMenuItem36.Name = "ToolStripMenuItem36"
-        Me.ToolStripMenuItem36.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem36.Text = "2 000 + 37"
+        Me.C3ca03bToolStripMenuItem.Name = "C3ca03bToolStripMenuItem"
+        Me.C3ca03bToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca03bToolStripMenuItem.Text = "2 000 + 37"
         '
         'AdditionsSansRetenueToolStripMenuItem
         '
-        Me.AdditionsSansRetenueToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem39, Me.NToolStripMenuItem, Me.NToolStripMenuItem1, Me.NToolStripMenuItem2})
+        Me.AdditionsSansRetenueToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C3ca04aToolStripMenuItem, Me.C3ca04bToolStripMenuItem, Me.C3ca04cToolStripMenuItem, Me.C3ca04dToolStripMenuItem})
         Me.AdditionsSansRetenueToolStripMenuItem.Name = "AdditionsSansRetenueToolStripMenuItem"
         Me.AdditionsSansRetenueToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
         Me.AdditionsSansRetenueToolStripMenuItem.Text = "Additions sans retenue"
         '
-        'ToolStripMenuItem39
+        'C3ca04aToolStripMenuItem
         '
-        Me.ToolStripMenuItem39.Name = "ToolStripMenuItem39"
-        Me.ToolStripMenuItem39.Size = New System.Drawing.Size(122, 22)
-        Me.ToolStripMenuItem39.Text = "8 + n"
+        Me.C3ca04aToolStripMenuItem.Name = "C3ca04aToolStripMenuItem"
+        Me.C3ca04aToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.C3ca04aToolStripMenuItem.Text = "8 + n"
         '
-        'NToolStripMenuItem
+        'C3ca04bToolStripMenuItem
         '
-        Me.NToolStripMenuItem.Name = "NToolStripMenuItem"
-        Me.NToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
-        Me.NToolStripMenuItem.Text = "80 + n"
+        Me.C3ca04bToolStripMenuItem.Name = "C3ca04bToolStripMenuItem"
+        Me.C3ca04bToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.C3ca04bToolStripMenuItem.Text = "80 + n"
         '
-        'NToolStripMenuItem1
+        'C3ca04cToolStripMenuItem
         '
-        Me.NToolStripMenuItem1.Name = "NToolStripMenuItem1"
-        Me.NToolStripMenuItem1.Size = New System.Drawing.Size(122, 22)
-        Me.NToolStripMenuItem1.Text = "800 + n"
+        Me.C3ca04cToolStripMenuItem.Name = "C3ca04cToolStripMenuItem"
+        Me.C3ca04cToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.C3ca04cToolStripMenuItem.Text = "800 + n"
         '
-        'NToolStripMenuItem2
+        'C3ca04dToolStripMenuItem
         '
-        Me.NToolStripMenuItem2.Name = "NToolStripMenuItem2"
-        Me.NToolStripMenuItem2.Size = New System.Drawing.Size(122, 22)
-        Me.NToolStripMenuItem2.Text = "8 000 + n"
+        Me.C3ca04dToolStripMenuItem.Name = "C3ca04dToolStripMenuItem"
+        Me.C3ca04dToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.C3ca04dToolStripMenuItem.Text = "8 000 + n"
         '
         'AdditionsAvecRetenuesToolStripMenuItem
         '
-        Me.AdditionsAvecRetenuesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NToolStripMenuItem3, Me.NToolStripMenuItem4, Me.NToolStripMenuItem5, Me.NToolStripMenuItem6})
+        Me.AdditionsAvecRetenuesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C3ca04eToolStripMenuItem, Me.C3ca04fToolStripMenuItem, Me.C3ca04gToolStripMenuItem, Me.C3ca04hToolStripMenuItem})
         Me.AdditionsAvecRetenuesToolStripMenuItem.Name = "AdditionsAvecRetenuesToolStripMenuItem"
         Me.AdditionsAvecRetenuesToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
         Me.AdditionsAvecRetenuesToolStripMenuItem.Text = "Additions avec retenues"
         '
-        'NToolStripMenuItem3
+        'C3ca04eToolStripMenuItem
         '
-        Me.NToolStripMenuItem3.Name = "NToolStripMenuItem3"
-        Me.NToolStripMenuItem3.Size = New System.Drawing.Size(122, 22)
-        Me.NToolStripMenuItem3.Text = "8 + n"
+        Me.C3ca04eToolStripMenuItem.Name = "C3ca04eToolStripMenuItem"
+        Me.C3ca04eToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.C3ca04eToolStripMenuItem.Text = "8 + n"
         '
-        'NToolStripMenuItem4
+        'C3ca04fToolStripMenuItem
         '
-        Me.NToolStripMenuItem4.Name = "NToolStripMenuItem4"
-        Me.NToolStripMenuItem4.Size = New System.Drawing.Size(122, 22)
-        Me.NToolStripMenuItem4.Text = "80 + n"
+        Me.C3ca04fToolStripMenuItem.Name = "C3ca04fToolStripMenuItem"
+        Me.C3ca04fToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.C3ca04fToolStripMenuItem.Text = "80 + n"
         '
-        'NToolStripMenuItem5
+        'C3ca04gToolStripMenuItem
         '
-        Me.NToolStripMenuItem5.Name = "NToolStripMenuItem5"
-        Me.NToolStripMenuItem5.Size = New System.Drawing.Size(122, 22)
-        Me.NToolStripMenuItem5.Text = "800 + n"
+        Me.C3ca04gToolStripMenuItem.Name = "C3ca04gToolStripMenuItem"
+        Me.C3ca04gToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.C3ca04gToolStripMenuItem.Text = "800 + n"
         '
-        'NToolStripMenuItem6
+        'C3ca04hToolStripMenuItem
         '
-        Me.NToolStripMenuItem6.Name = "NToolStripMenuItem6"
-        Me.NToolStripMenuItem6.Size = New System.Drawing.Size(122, 22)
-        Me.NToolStripMenuItem6.Text = "8 000 + n"
+        Me.C3ca04hToolStripMenuItem.Name = "C3ca04hToolStripMenuItem"
+        Me.C3ca04hToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.C3ca04hToolStripMenuItem.Text = "8 000 + n"
         '
         'MultiplesDe25ToolStripMenuItem
         '
@@ -985,39 +985,39 @@ Partial Class Frm_Main
         Me.MultiplesDe250ToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
         Me.MultiplesDe250ToolStripMenuItem.Text = "Multiples de 250"
         '
-        'ToolStripMenuItem44
+        'C3ca08aToolStripMenuItem
         '
-        Me.ToolStripMenuItem44.Name = "ToolStripMenuItem44"
-        Me.ToolStripMenuItem44.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem44.Text = "45 + 7,2"
+        Me.C3ca08aToolStripMenuItem.Name = "C3ca08aToolStripMenuItem"
+        Me.C3ca08aToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca08aToolStripMenuItem.Text = "45 + 7,2"
         '
-        'ToolStripMenuItem45
+        'C3ca08bToolStripMenuItem
         '
-        Me.ToolStripMenuItem45.Name = "ToolStripMenuItem45"
-        Me.ToolStripMenuItem45.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem45.Text = "27,4 + 17,5"
+        Me.C3ca08bToolStripMenuItem.Name = "C3ca08bToolStripMenuItem"
+        Me.C3ca08bToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca08bToolStripMenuItem.Text = "27,4 + 17,5"
         '
-        'ToolStripMenuItem48
+        'C3ca09ToolStripMenuItem
         '
-        Me.ToolStripMenuItem48.Name = "ToolStripMenuItem48"
-        Me.ToolStripMenuItem48.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem48.Text = "10,5 = 10 + ?"
+        Me.C3ca09ToolStripMenuItem.Name = "C3ca09ToolStripMenuItem"
+        Me.C3ca09ToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca09ToolStripMenuItem.Text = "10,5 = 10 + ?"
         '
-        'ToolStripMenuItem49
+        'C3ca10ToolStripMenuItem
         '
-        Me.ToolStripMenuItem49.Name = "ToolStripMenuItem49"
-        Me.ToolStripMenuItem49.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem49.Text = "18,2 + ? = 19"
+        Me.C3ca10ToolStripMenuItem.Name = "C3ca10ToolStripMenuItem"
+        Me.C3ca10ToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca10ToolStripMenuItem.Text = "18,2 + ? = 19"
         '
-        'ToolStripMenuItem50
+        'C3ca11ToolStripMenuItem
         '
-        Me.ToolStripMenuItem50.Name = "ToolStripMenuItem50"
-        Me.ToolStripMenuItem50.Size = New System.Drawing.Size(200, 22)
-        Me.ToolStripMenuItem50.Text = "2,5 + 2,5 = ?"
+        Me.C3ca11ToolStripMenuItem.Name = "C3ca11ToolStripMenuItem"
+        Me.C3ca11ToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.C3ca11ToolStripMenuItem.Text = "2,5 + 2,5 = ?"
         '
         'SoustractionToolStripMenuItem1
         '
-        Me.SoustractionToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Retrancher10ToolStripMenuItem1, Me.Retrancher100ToolStripMenuItem1, Me.Retrancher1000ToolStripMenuItem, Me.ToolStripMenuItem37, Me.ToolStripMenuItem38, Me.SoustractionsSansRetenueToolStripMenuItem, Me.SoustractionsAvecRetenuesToolStripMenuItem})
+        Me.SoustractionToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Retrancher10ToolStripMenuItem1, Me.Retrancher100ToolStripMenuItem1, Me.Retrancher1000ToolStripMenuItem, Me.C3ca03cToolStripMenuItem, Me.C3ca03dToolStripMenuItem, Me.SoustractionsSansRetenueToolStripMenuItem, Me.SoustractionsAvecRetenuesToolStripMenuItem})
         Me.SoustractionToolStripMenuItem1.Name = "SoustractionToolStripMenuItem1"
         Me.SoustractionToolStripMenuItem1.Size = New System.Drawing.Size(153, 22)
         Me.SoustractionToolStripMenuItem1.Text = "Soustraction"
@@ -1040,48 +1040,48 @@ Partial Class Frm_Main
         Me.Retrancher1000ToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
         Me.Retrancher1000ToolStripMenuItem.Text = "3 000 - 2 000"
         '
-        'ToolStripMenuItem37
+        'C3ca03cToolStripMenuItem
         '
-        Me.ToolStripMenuItem37.Name = "ToolStripMenuItem37"
-        Me.ToolStripMenuItem37.Size = New System.Drawing.Size(220, 22)
-        Me.ToolStripMenuItem37.Text = "270 - 70"
+        Me.C3ca03cToolStripMenuItem.Name = "C3ca03cToolStripMenuItem"
+        Me.C3ca03cToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
+        Me.C3ca03cToolStripMenuItem.Text = "270 - 70"
         '
-        'ToolStripMenuItem38
+        'C3ca03dToolStripMenuItem
         '
-        Me.ToolStripMenuItem38.Name = "ToolStripMenuItem38"
-        Me.ToolStripMenuItem38.Size = New System.Drawing.Size(220, 22)
-        Me.ToolStripMenuItem38.Text = "2 037 - 37"
+        Me.C3ca03dToolStripMenuItem.Name = "C3ca03dToolStripMenuItem"
+        Me.C3ca03dToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
+        Me.C3ca03dToolStripMenuItem.Text = "2 037 - 37"
         '
         'SoustractionsSansRetenueToolStripMenuItem
         '
-        Me.SoustractionsSansRetenueToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NToolStripMenuItem7, Me.NToolStripMenuItem8, Me.NToolStripMenuItem9, Me.NToolStripMenuItem10})
+        Me.SoustractionsSansRetenueToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C3ca04iToolStripMenuItem, Me.C3ca04jToolStripMenuItem, Me.C3ca04kToolStripMenuItem, Me.C3ca04lToolStripMenuItem})
         Me.SoustractionsSansRetenueToolStripMenuItem.Name = "SoustractionsSansRetenueToolStripMenuItem"
         Me.SoustractionsSansRetenueToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
         Me.SoustractionsSansRetenueToolStripMenuItem.Text = "Soustractions sans retenue"
         '
-        'NToolStripMenuItem7
+        'C3ca04iToolStripMenuItem
         '
-        Me.NToolStripMenuItem7.Name = "NToolStripMenuItem7"
-        Me.NToolStripMenuItem7.Size = New System.Drawing.Size(119, 22)
-        Me.NToolStripMenuItem7.Text = "n - 9"
+        Me.C3ca04iToolStripMenuItem.Name = "C3ca04iToolStripMenuItem"
+        Me.C3ca04iToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
+        Me.C3ca04iToolStripMenuItem.Text = "n - 9"
         '
-        'NToolStripMenuItem8
+        'C3ca04jToolStripMenuItem
         '
-        Me.NToolStripMenuItem8.Name = "NToolStripMenuItem8"
-        Me.NToolStripMenuItem8.Size = New System.Drawing.Size(119, 22)
-        Me.NToolStripMenuItem8.Text = "n - 90"
+        Me.C3ca04jToolStripMenuItem.Name = "C3ca04jToolStripMenuItem"
+        Me.C3ca04jToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
+        Me.C3ca04jToolStripMenuItem.Text = "n - 90"
         '
-        'NToolStripMenuItem9
+        'C3ca04kToolStripMenuItem
         '
-        Me.NToolStripMenuItem9.Name = "NToolStripMenuItem9"
-        Me.NToolStripMenuItem9.Size = New System.Drawing.Size(119, 22)
-        Me.NToolStripMenuItem9.Text = "n - 900"
+        Me.C3ca04kToolStripMenuItem.Name = "C3ca04kToolStripMenuItem"
+        Me.C3ca04kToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
+        Me.C3ca04kToolStripMenuItem.Text = "n - 900"
         '
-        'NToolStripMenuItem10
+        'C3ca04lToolStripMenuItem
         '
-        Me.NToolStripMenuItem10.Name = "NToolStripMenuItem10"
-        Me.NToolStripMenuItem10.Size = New System.Drawing.Size(119, 22)
-        Me.NToolStripMenuItem10.Text = "n - 9 000"
+        Me.C3ca04lToolStripMenuItem.Name = "C3ca04lToolStripMenuItem"
+        Me.C3ca04lToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
+        Me.C3ca04lToolStripMenuItem.Text = "n - 9 000"
         '
         'SoustractionsAvecRetenuesToolStripMenuItem
         '
@@ -1116,52 +1116,52 @@ Partial Class Frm_Main
         '
         'ComplémentsToolStripMenuItem1
         '
-        Me.ComplémentsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem33, Me.ToolStripMenuItem18, Me.ToolStripMenuItem72, Me.ToolStripMenuItem73, Me.À270ToolStripMenuItem1, Me.À2037ToolStripMenuItem1, Me.ToolStripMenuItem43, Me.ToolStripMenuItem40, Me.ToolStripMenuItem41})
+        Me.ComplémentsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C3ca01bToolStripMenuItem, Me.C3ca02gToolStripMenuItem, Me.C3ca02hToolStripMenuItem, Me.C3ca02iToolStripMenuItem, Me.À270ToolStripMenuItem1, Me.À2037ToolStripMenuItem1, Me.C3ca05ToolStripMenuItem, Me.C3ca06aToolStripMenuItem, Me.C3ca06bToolStripMenuItem})
         Me.ComplémentsToolStripMenuItem1.Name = "ComplémentsToolStripMenuItem1"
         Me.ComplémentsToolStripMenuItem1.Size = New System.Drawing.Size(153, 22)
         Me.ComplémentsToolStripMenuItem1.Text = "Compléments"
         '
-        'ToolStripMenuItem33
+        'C3ca01bToolStripMenuItem
         '
-        Me.ToolStripMenuItem33.Name = "ToolStripMenuItem33"
-        Me.ToolStripMenuItem33.Size = New System.Drawing.Size(161, 22)
-        Me.ToolStripMenuItem33.Text = "7 + ? = 11"
+        Me.C3ca01bToolStripMenuItem.Name = "C3ca01bToolStripMenuItem"
+        Me.C3ca01bToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.C3ca01bToolStripMenuItem.Text = "7 + ? = 11"
         '
-        'ToolStripMenuItem18
+        'C3ca02gToolStripMenuItem
         '
-        Me.ToolStripMenuItem18.Name = "ToolStripMenuItem18"
-        Me.ToolStripMenuItem18.Size = New System.Drawing.Size(161, 22)
-        Me.ToolStripMenuItem18.Text = "20 + ? = 60"
+        Me.C3ca02gToolStripMenuItem.Name = "C3ca02gToolStripMenuItem"
+        Me.C3ca02gToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.C3ca02gToolStripMenuItem.Text = "20 + ? = 60"
         '
-        'ToolStripMenuItem72
+        'C3ca02hToolStripMenuItem
         '
-        Me.ToolStripMenuItem72.Name = "ToolStripMenuItem72"
-        Me.ToolStripMenuItem72.Size = New System.Drawing.Size(161, 22)
-        Me.ToolStripMenuItem72.Text = "200 + ? = 600"
+        Me.C3ca02hToolStripMenuItem.Name = "C3ca02hToolStripMenuItem"
+        Me.C3ca02hToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.C3ca02hToolStripMenuItem.Text = "200 + ? = 600"
         '
-        'ToolStripMenuItem73
+        'C3ca02iToolStripMenuItem
         '
-        Me.ToolStripMenuItem73.Name = "ToolStripMenuItem73"
-        Me.ToolStripMenuItem73.Size = New System.Drawing.Size(161, 22)
-        Me.ToolStripMenuItem73.Text = "2 000 + ? = 6 000"
+        Me.C3ca02iToolStripMenuItem.Name = "C3ca02iToolStripMenuItem"
+        Me.C3ca02iToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.C3ca02iToolStripMenuItem.Text = "2 000 + ? = 6 000"
         '
-        'ToolStripMenuItem43
+        'C3ca05ToolStripMenuItem
         '
-        Me.ToolStripMenuItem43.Name = "ToolStripMenuItem43"
-        Me.ToolStripMenuItem43.Size = New System.Drawing.Size(161, 22)
-        Me.ToolStripMenuItem43.Text = "16 + ? = 20"
+        Me.C3ca05ToolStripMenuItem.Name = "C3ca05ToolStripMenuItem"
+        Me.C3ca05ToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.C3ca05ToolStripMenuItem.Text = "16 + ? = 20"
         '
-        'ToolStripMenuItem40
+        'C3ca06aToolStripMenuItem
         '
-        Me.ToolStripMenuItem40.Name = "ToolStripMenuItem40"
-        Me.ToolStripMenuItem40.Size = New System.Drawing.Size(161, 22)
-        Me.ToolStripMenuItem40.Text = "30 + ? = 100"
+        Me.C3ca06aToolStripMenuItem.Name = "C3ca06aToolStripMenuItem"
+        Me.C3ca06aToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.C3ca06aToolStripMenuItem.Text = "30 + ? = 100"
         '
-        'ToolStripMenuItem41
+        'C3ca06bToolStripMenuItem
         '
-        Me.ToolStripMenuItem41.Name = "ToolStripMenuItem41"
-        Me.ToolStripMenuItem41.Size = New System.Drawing.Size(161, 22)
-        Me.ToolStripMenuItem41.Text = "1 360 + ? = 1 400"
+        Me.C3ca06bToolStripMenuItem.Name = "C3ca06bToolStripMenuItem"
+        Me.C3ca06bToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.C3ca06bToolStripMenuItem.Text = "1 360 + ? = 1 400"
         '
         'À270ToolStripMenuItem1
         '
@@ -1177,16 +1177,16 @@ Partial Class Frm_Main
         '
         'MultiplicationsToolStripMenuItem
         '
-        Me.MultiplicationsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TablesToolStripMenuItem2, Me.X8ToolStripMenuItem, Me.nx10ToolStripMenuItem, Me.nx100ToolStripMenuItem, Me.nx1000ToolStripMenuItem, Me.X4ToolStripMenuItem, Me.X8ToolStripMenuItem1, Me.X30ToolStripMenuItem, Me.X10ToolStripMenuItem, Me.X100ToolStripMenuItem, Me.X1000ToolStripMenuItem, Me.X1ToolStripMenuItem})
+        Me.MultiplicationsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TablesXToolStripMenuItem, Me.X8ToolStripMenuItem, Me.nx10ToolStripMenuItem, Me.nx100ToolStripMenuItem, Me.nx1000ToolStripMenuItem, Me.X4ToolStripMenuItem, Me.X8ToolStripMenuItem1, Me.X30ToolStripMenuItem, Me.X10ToolStripMenuItem, Me.X100ToolStripMenuItem, Me.X1000ToolStripMenuItem, Me.X1ToolStripMenuItem})
         Me.MultiplicationsToolStripMenuItem.Name = "MultiplicationsToolStripMenuItem"
         Me.MultiplicationsToolStripMenuItem.Size = New System.Drawing.Size(153, 22)
         Me.MultiplicationsToolStripMenuItem.Text = "Multiplications"
         '
-        'TablesToolStripMenuItem2
+        'TablesXToolStripMenuItem
         '
-        Me.TablesToolStripMenuItem2.Name = "TablesToolStripMenuItem2"
-        Me.TablesToolStripMenuItem2.Size = New System.Drawing.Size(152, 22)
-        Me.TablesToolStripMenuItem2.Text = "Tables x"
+        Me.TablesXToolStripMenuItem.Name = "TablesXToolStripMenuItem"
+        Me.TablesXToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.TablesXToolStripMenuItem.Text = "Tables x"
         '
         'X8ToolStripMenuItem
         '
@@ -1256,58 +1256,58 @@ Partial Class Frm_Main
         '
         'DivisionsToolStripMenuItem
         '
-        Me.DivisionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem51, Me.ToolStripMenuItem52, Me.ToolStripMenuItem53, Me.ToolStripMenuItem54, Me.ToolStripMenuItem55, Me.ToolStripMenuItem56, Me.ToolStripMenuItem57, Me.ToolStripMenuItem58, Me.NbresRepèresToolStripMenuItem, Me.ToolStripMenuItem59, Me.ToolStripMenuItem60, Me.ToolStripMenuItem61})
+        Me.DivisionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C3ca15dToolStripMenuItem, Me.C3ca15eToolStripMenuItem, Me.C3ca15fToolStripMenuItem, Me.C3ca16dToolStripMenuItem, Me.C3ca16eToolStripMenuItem, Me.C3ca16fToolStripMenuItem, Me.C3ca16gToolStripMenuItem, Me.C3ca16hToolStripMenuItem, Me.NbresRepèresToolStripMenuItem, Me.C3ca18dToolStripMenuItem, Me.C3ca18eToolStripMenuItem, Me.C3ca18fToolStripMenuItem})
         Me.DivisionsToolStripMenuItem.Name = "DivisionsToolStripMenuItem"
         Me.DivisionsToolStripMenuItem.Size = New System.Drawing.Size(153, 22)
         Me.DivisionsToolStripMenuItem.Text = "Divisions"
         '
-        'ToolStripMenuItem51
+        'C3ca15dToolStripMenuItem
         '
-        Me.ToolStripMenuItem51.Name = "ToolStripMenuItem51"
-        Me.ToolStripMenuItem51.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem51.Text = "n ÷ 10"
+        Me.C3ca15dToolStripMenuItem.Name = "C3ca15dToolStripMenuItem"
+        Me.C3ca15dToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca15dToolStripMenuItem.Text = "n ÷ 10"
         '
-        'ToolStripMenuItem52
+        'C3ca15eToolStripMenuItem
         '
-        Me.ToolStripMenuItem52.Name = "ToolStripMenuItem52"
-        Me.ToolStripMenuItem52.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem52.Text = "n ÷ 100"
+        Me.C3ca15eToolStripMenuItem.Name = "C3ca15eToolStripMenuItem"
+        Me.C3ca15eToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca15eToolStripMenuItem.Text = "n ÷ 100"
         '
-        'ToolStripMenuItem53
+        'C3ca15fToolStripMenuItem
         '
-        Me.ToolStripMenuItem53.Name = "ToolStripMenuItem53"
-        Me.ToolStripMenuItem53.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem53.Text = "n ÷ 1 000"
+        Me.C3ca15fToolStripMenuItem.Name = "C3ca15fToolStripMenuItem"
+        Me.C3ca15fToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca15fToolStripMenuItem.Text = "n ÷ 1 000"
         '
-        'ToolStripMenuItem54
+        'C3ca16dToolStripMenuItem
         '
-        Me.ToolStripMenuItem54.Name = "ToolStripMenuItem54"
-        Me.ToolStripMenuItem54.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem54.Text = "120 ÷ 4"
+        Me.C3ca16dToolStripMenuItem.Name = "C3ca16dToolStripMenuItem"
+        Me.C3ca16dToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca16dToolStripMenuItem.Text = "120 ÷ 4"
         '
-        'ToolStripMenuItem55
+        'C3ca16eToolStripMenuItem
         '
-        Me.ToolStripMenuItem55.Name = "ToolStripMenuItem55"
-        Me.ToolStripMenuItem55.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem55.Text = "120 ÷ 30"
+        Me.C3ca16eToolStripMenuItem.Name = "C3ca16eToolStripMenuItem"
+        Me.C3ca16eToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca16eToolStripMenuItem.Text = "120 ÷ 30"
         '
-        'ToolStripMenuItem56
+        'C3ca16fToolStripMenuItem
         '
-        Me.ToolStripMenuItem56.Name = "ToolStripMenuItem56"
-        Me.ToolStripMenuItem56.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem56.Text = "3 200 ÷ 8"
+        Me.C3ca16fToolStripMenuItem.Name = "C3ca16fToolStripMenuItem"
+        Me.C3ca16fToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca16fToolStripMenuItem.Text = "3 200 ÷ 8"
         '
-        'ToolStripMenuItem57
+        'C3ca16gToolStripMenuItem
         '
-        Me.ToolStripMenuItem57.Name = "ToolStripMenuItem57"
-        Me.ToolStripMenuItem57.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem57.Text = "3 200 ÷ 400"
+        Me.C3ca16gToolStripMenuItem.Name = "C3ca16gToolStripMenuItem"
+        Me.C3ca16gToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca16gToolStripMenuItem.Text = "3 200 ÷ 400"
         '
-        'ToolStripMenuItem58
+        'C3ca16hToolStripMenuItem
         '
-        Me.ToolStripMenuItem58.Name = "ToolStripMenuItem58"
-        Me.ToolStripMenuItem58.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem58.Text = "600 ÷ 20"
+        Me.C3ca16hToolStripMenuItem.Name = "C3ca16hToolStripMenuItem"
+        Me.C3ca16hToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca16hToolStripMenuItem.Text = "600 ÷ 20"
         '
         'NbresRepèresToolStripMenuItem
         '
@@ -1315,67 +1315,67 @@ Partial Class Frm_Main
         Me.NbresRepèresToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.NbresRepèresToolStripMenuItem.Text = "Nbres repères"
         '
-        'ToolStripMenuItem59
+        'C3ca18dToolStripMenuItem
         '
-        Me.ToolStripMenuItem59.Name = "ToolStripMenuItem59"
-        Me.ToolStripMenuItem59.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem59.Text = "3,7 ÷ 10"
+        Me.C3ca18dToolStripMenuItem.Name = "C3ca18dToolStripMenuItem"
+        Me.C3ca18dToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca18dToolStripMenuItem.Text = "3,7 ÷ 10"
         '
-        'ToolStripMenuItem60
+        'C3ca18eToolStripMenuItem
         '
-        Me.ToolStripMenuItem60.Name = "ToolStripMenuItem60"
-        Me.ToolStripMenuItem60.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem60.Text = "3.7 ÷ 100"
+        Me.C3ca18eToolStripMenuItem.Name = "C3ca18eToolStripMenuItem"
+        Me.C3ca18eToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca18eToolStripMenuItem.Text = "3.7 ÷ 100"
         '
-        'ToolStripMenuItem61
+        'C3ca18fToolStripMenuItem
         '
-        Me.ToolStripMenuItem61.Name = "ToolStripMenuItem61"
-        Me.ToolStripMenuItem61.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem61.Text = "3.7 ÷ 1 000"
+        Me.C3ca18fToolStripMenuItem.Name = "C3ca18fToolStripMenuItem"
+        Me.C3ca18fToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.C3ca18fToolStripMenuItem.Text = "3.7 ÷ 1 000"
         '
         'CalculRéfléchiToolStripMenuItem1
         '
-        Me.CalculRéfléchiToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem62, Me.ToolStripMenuItem63, Me.MariagesDeNombresToolStripMenuItem1, Me.SommeDentiersÀ2ChiffresToolStripMenuItem, Me.DifférenceDentiersÀ2ChiffresToolStripMenuItem, Me.SommeDeDécimauxToolStripMenuItem, Me.DifférenceDeDécimauxToolStripMenuItem, Me.ToolStripMenuItem67, Me.Double100ToolStripMenuItem, Me.Moitié100ToolStripMenuItem1, Me.QuadrupleToolStripMenuItem, Me.QuartToolStripMenuItem, Me.MultiplierPar5ToolStripMenuItem, Me.MultiplierPar20ToolStripMenuItem, Me.MultiplierPar50ToolStripMenuItem, Me.DiviserPar5ToolStripMenuItem, Me.DiviserPar20ToolStripMenuItem, Me.DiviserPar50ToolStripMenuItem, Me.MultiplierPar1112ToolStripMenuItem})
+        Me.CalculRéfléchiToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C3cr01aToolStripMenuItem, Me.C3cr01bToolStripMenuItem, Me.MariagesDeNombresToolStripMenuItem1, Me.SommeDentiersÀ2ChiffresToolStripMenuItem, Me.DifférenceDentiersÀ2ChiffresToolStripMenuItem, Me.SommeDeDécimauxToolStripMenuItem, Me.DifférenceDeDécimauxToolStripMenuItem, Me.C3cr05ToolStripMenuItem, Me.Double100ToolStripMenuItem, Me.Moitié100ToolStripMenuItem1, Me.QuadrupleToolStripMenuItem, Me.QuartToolStripMenuItem, Me.MultiplierPar5ToolStripMenuItem, Me.MultiplierPar20ToolStripMenuItem, Me.MultiplierPar50ToolStripMenuItem, Me.DiviserPar5ToolStripMenuItem, Me.DiviserPar20ToolStripMenuItem, Me.DiviserPar50ToolStripMenuItem, Me.MultiplierPar1112ToolStripMenuItem})
         Me.CalculRéfléchiToolStripMenuItem1.Name = "CalculRéfléchiToolStripMenuItem1"
         Me.CalculRéfléchiToolStripMenuItem1.Size = New System.Drawing.Size(191, 22)
         Me.CalculRéfléchiToolStripMenuItem1.Text = "Calcul réfléchi"
         '
-        'ToolStripMenuItem62
+        'C3cr01aToolStripMenuItem
         '
-        Me.ToolStripMenuItem62.Name = "ToolStripMenuItem62"
-        Me.ToolStripMenuItem62.Size = New System.Drawing.Size(236, 22)
-        Me.ToolStripMenuItem62.Text = "123 - 56"
+        Me.C3cr01aToolStripMenuItem.Name = "C3cr01aToolStripMenuItem"
+        Me.C3cr01aToolStripMenuItem.Size = New System.Drawing.Size(236, 22)
+        Me.C3cr01aToolStripMenuItem.Text = "123 - 56"
         '
-        'ToolStripMenuItem63
+        'C3cr01bToolStripMenuItem
         '
-        Me.ToolStripMenuItem63.Name = "ToolStripMenuItem63"
-        Me.ToolStripMenuItem63.Size = New System.Drawing.Size(236, 22)
-        Me.ToolStripMenuItem63.Text = "452 + 149"
+        Me.C3cr01bToolStripMenuItem.Name = "C3cr01bToolStripMenuItem"
+        Me.C3cr01bToolStripMenuItem.Size = New System.Drawing.Size(236, 22)
+        Me.C3cr01bToolStripMenuItem.Text = "452 + 149"
         '
         'MariagesDeNombresToolStripMenuItem1
         '
-        Me.MariagesDeNombresToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem64, Me.ToolStripMenuItem65, Me.ToolStripMenuItem66})
+        Me.MariagesDeNombresToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C3cr02aToolStripMenuItem, Me.C3cr02bToolStripMenuItem, Me.C3cr02cToolStripMenuItem})
         Me.MariagesDeNombresToolStripMenuItem1.Name = "MariagesDeNombresToolStripMenuItem1"
         Me.MariagesDeNombresToolStripMenuItem1.Size = New System.Drawing.Size(236, 22)
         Me.MariagesDeNombresToolStripMenuItem1.Text = "Mariages de nombres"
         '
-        'ToolStripMenuItem64
+        'C3cr02aToolStripMenuItem
         '
-        Me.ToolStripMenuItem64.Name = "ToolStripMenuItem64"
-        Me.ToolStripMenuItem64.Size = New System.Drawing.Size(176, 22)
-        Me.ToolStripMenuItem64.Text = "153 + 37"
+        Me.C3cr02aToolStripMenuItem.Name = "C3cr02aToolStripMenuItem"
+        Me.C3cr02aToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.C3cr02aToolStripMenuItem.Text = "153 + 37"
         '
-        'ToolStripMenuItem65
+        'C3cr02bToolStripMenuItem
         '
-        Me.ToolStripMenuItem65.Name = "ToolStripMenuItem65"
-        Me.ToolStripMenuItem65.Size = New System.Drawing.Size(176, 22)
-        Me.ToolStripMenuItem65.Text = "153 + 34 + 37"
+        Me.C3cr02bToolStripMenuItem.Name = "C3cr02bToolStripMenuItem"
+        Me.C3cr02bToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.C3cr02bToolStripMenuItem.Text = "153 + 34 + 37"
         '
-        'ToolStripMenuItem66
+        'C3cr02cToolStripMenuItem
         '
-        Me.ToolStripMenuItem66.Name = "ToolStripMenuItem66"
-        Me.ToolStripMenuItem66.Size = New System.Drawing.Size(176, 22)
-        Me.ToolStripMenuItem66.Text = "122 + 88 + 17 + 383"
+        Me.C3cr02cToolStripMenuItem.Name = "C3cr02cToolStripMenuItem"
+        Me.C3cr02cToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.C3cr02cToolStripMenuItem.Text = "122 + 88 + 17 + 383"
         '
         'SommeDentiersÀ2ChiffresToolStripMenuItem
         '
@@ -1401,11 +1401,11 @@ Partial Class Frm_Main
         Me.DifférenceDeDécimauxToolStripMenuItem.Size = New System.Drawing.Size(236, 22)
         Me.DifférenceDeDécimauxToolStripMenuItem.Text = "Différence de décimaux"
         '
-        'ToolStripMenuItem67
+        'C3cr05ToolStripMenuItem
         '
-        Me.ToolStripMenuItem67.Name = "ToolStripMenuItem67"
-        Me.ToolStripMenuItem67.Size = New System.Drawing.Size(236, 22)
-        Me.ToolStripMenuItem67.Text = "7,12 + ? = 8"
+        Me.C3cr05ToolStripMenuItem.Name = "C3cr05ToolStripMenuItem"
+        Me.C3cr05ToolStripMenuItem.Size = New System.Drawing.Size(236, 22)
+        Me.C3cr05ToolStripMenuItem.Text = "7,12 + ? = 8"
         '
         'Double100ToolStripMenuItem
         '
@@ -1479,12 +1479,12 @@ Partial Class Frm_Main
         Me.GrilleDeCompétencesToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
         Me.GrilleDeCompétencesToolStripMenuItem.Text = "Grille de compétences"
         '
-        'ToolStripMenuItem1
+        'AideToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AProposToolStripMenuItem})
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(24, 20)
-        Me.ToolStripMenuItem1.Text = "?"
+        Me.AideToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AProposToolStripMenuItem})
+        Me.AideToolStripMenuItem.Name = "AideToolStripMenuItem"
+        Me.AideToolStripMenuItem.Size = New System.Drawing.Size(24, 20)
+        Me.AideToolStripMenuItem.Text = "?"
         '
         'AProposToolStripMenuItem
         '
@@ -1798,11 +1798,11 @@ Partial Class Frm_Main
         Me.ButtonVerifier.Text = "Vérifier"
         Me.ButtonVerifier.UseVisualStyleBackColor = True
         '
-        'TablesToolStripMenuItem3
+        'TablesPlusToolStripMenuItem
         '
-        Me.TablesToolStripMenuItem3.Name = "TablesToolStripMenuItem3"
-        Me.TablesToolStripMenuItem3.Size = New System.Drawing.Size(200, 22)
-        Me.TablesToolStripMenuItem3.Text = "Tables +"
+        Me.TablesPlusToolStripMenuItem.Name = "TablesPlusToolStripMenuItem"
+        Me.TablesPlusToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.TablesPlusToolStripMenuItem.Text = "Tables +"
         '
         'ExtendedTextboxMax
         '
@@ -2072,7 +2072,7 @@ Partial Class Frm_Main
     Friend WithEvents AdditionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SoustractionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Cycle3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Ajouter1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Ajouter2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Ajouter5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -2100,11 +2100,11 @@ Partial Class Frm_Main
     Friend WithEvents CalculRéfléchiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Ajouter7À98ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Ajouter5À236ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr02aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr02bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr02cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr02dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr02gToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AdditionsSansRetenuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddtionsAvecRetenuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
@@ -2133,31 +2133,31 @@ Partial Class Frm_Main
     Friend WithEvents ExtendedTextbox4 As CalculMental.ExtendedTextbox
     Friend WithEvents ExtendedTextbox3 As CalculMental.ExtendedTextbox
     Friend WithEvents ExtendedTextbox2 As CalculMental.ExtendedTextbox
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04eToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04fToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04gToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04hToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04iToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca04jToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnNombrePairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnNombreImpairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnMultipleDe5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnNombreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnNombreToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca05cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca05dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Friend WithEvents Calculer200500ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Enlever7à98ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Enlever5à236ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MariagesDeNombresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr05aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr05bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr05cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GrilleDesCompétencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ÀUnNombrePairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ÀUnNombreImpairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -2170,54 +2170,54 @@ Partial Class Frm_Main
     Friend WithEvents CalculRéfléchiToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GrilleDeCompétencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AdditionToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TablesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca01aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca02aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca02bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca02cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SoustractionToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Retrancher10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Retrancher100ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Retrancher1000ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AProposToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem36 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem37 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca03aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca03bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca03cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca03dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AdditionsSansRetenueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem39 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AdditionsAvecRetenuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04eToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04fToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    Friend WithEvents NToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04gToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04hToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SoustractionsSansRetenueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04iToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04jToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04kToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca04lToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SoustractionsAvecRetenuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents N7ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents N70ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents N700ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents N7000ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ComplémentsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem40 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem41 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem43 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca06aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca06bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca05ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MultiplesDe25ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MultiplesDe250ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem44 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem45 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca08aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca08bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ModeÉvaluationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem46 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem48 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem49 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem50 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr02eToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr02fToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca09ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca11ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PanelTitreMenu As System.Windows.Forms.Panel
     Friend WithEvents LabelMenuClique As System.Windows.Forms.Label
     Friend WithEvents ButtonGenerer As System.Windows.Forms.Button
@@ -2232,7 +2232,7 @@ Partial Class Frm_Main
     Friend WithEvents LabelScore As System.Windows.Forms.Label
     Friend WithEvents ButtonVerifier As System.Windows.Forms.Button
     Friend WithEvents MultiplicationsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TablesToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TablesXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents X8ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents nx10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents nx100ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -2246,24 +2246,24 @@ Partial Class Frm_Main
     Friend WithEvents ComplémentsÀ10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ComplémentsÀ20ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ComplémentsÀ100ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem47 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem68 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca09cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca09dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DizaineSupérieureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem42 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca09fToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca09gToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca06eToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca06fToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AB10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents De50À70IlYAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem69 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2ca06dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SoustractionSansRetenueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem70 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem71 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem72 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem73 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr03cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C2cr03dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca02gToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca02hToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca02iToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents À270ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents À2037ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TablesToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C3ca01bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TablesPlusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

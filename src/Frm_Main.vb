@@ -46,36 +46,36 @@ Partial Public Class Frm_Main
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents DivisionsToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem51 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem52 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem53 As ToolStripMenuItem
+    Friend WithEvents C3ca15dToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3ca15eToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3ca15fToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents X4ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents X8ToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents X30ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem54 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem55 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem56 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem57 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem58 As ToolStripMenuItem
+    Friend WithEvents C3ca16dToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3ca16eToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3ca16fToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3ca16gToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3ca16hToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents NbresRepèresToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents X10ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents X100ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents X1000ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem59 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem60 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem61 As ToolStripMenuItem
+    Friend WithEvents C3ca18dToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3ca18eToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3ca18fToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents X1ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem62 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem63 As ToolStripMenuItem
+    Friend WithEvents C3cr01aToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3cr01bToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents MariagesDeNombresToolStripMenuItem1 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem64 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem65 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem66 As ToolStripMenuItem
+    Friend WithEvents C3cr02aToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3cr02bToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3cr02cToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SommeDentiersÀ2ChiffresToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents DifférenceDentiersÀ2ChiffresToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SommeDeDécimauxToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents DifférenceDeDécimauxToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem67 As ToolStripMenuItem
+    Friend WithEvents C3cr05ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Double100ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Moitié100ToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents QuadrupleToolStripMenuItem As ToolStripMenuItem

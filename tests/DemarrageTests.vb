@@ -23,8 +23,8 @@ Public Class DemarrageTests
     End Sub
 
     <Theory>
-    <InlineData("TablesToolStripMenuItem3")>
-    <InlineData("TablesToolStripMenuItem2")>
+    <InlineData("TablesPlusToolStripMenuItem")>
+    <InlineData("TablesXToolStripMenuItem")>
     Sub Tables_MontrentLesTablesDAdditionEtDeMultiplication(nomDuMenu As String)
         Using fenetre = OuvrirFenetrePrincipale()
             Dim grilles As New List(Of DataGridView)

@@ -2,7 +2,7 @@ Public Class ExercicesTests
 
     ''' <summary>Les exercices : les feuilles des menus des cycles, sauf les tables de Cycle 3 et les grilles.</summary>
     Shared Function Exercices(fenetre As Form, ParamArray cycles As String()) As List(Of ToolStripMenuItem)
-        Dim exclus = {"TablesToolStripMenuItem3", "TablesToolStripMenuItem2", "GrilleDesCompétencesToolStripMenuItem", "GrilleDeCompétencesToolStripMenuItem"}
+        Dim exclus = {"TablesPlusToolStripMenuItem", "TablesXToolStripMenuItem", "GrilleDesCompétencesToolStripMenuItem", "GrilleDeCompétencesToolStripMenuItem"}
         Return cycles.
             SelectMany(Function(cycle) SousMenus(Menu(fenetre, cycle).DropDownItems)).
             Where(Function(item) item.DropDownItems.Count = 0 AndAlso Not exclus.Contains(item.Name)).ToList()
@@ -33,7 +33,7 @@ Public Class ExercicesTests
     Sub PlusUn_ChoisiApresUnAutreExercice_LesBonnesReponsesDonnentCentPourCent()
         Using fenetre = OuvrirFenetrePrincipale()
             Menu(fenetre, "Ajouter100ToolStripMenuItem").PerformClick()
-            Menu(fenetre, "ToolStripMenuItem8").PerformClick()
+            Menu(fenetre, "C2ca04aToolStripMenuItem").PerformClick()
             Assert.Equal("100 % de réussite.", RepondreJusteEtVerifier(fenetre))
         End Using
     End Sub
@@ -41,7 +41,7 @@ Public Class ExercicesTests
     <Fact>
     Sub ComplementsALaCentaineSuperieure_LesNombresOntZeroUnites()
         Using fenetre = OuvrirFenetrePrincipale()
-            Menu(fenetre, "ToolStripMenuItem41").PerformClick()
+            Menu(fenetre, "C3ca06bToolStripMenuItem").PerformClick()
             Assert.All(Questions(fenetre), Sub(question) Assert.Equal(0.0, Nombres(question)(0) Mod 10))
         End Using
     End Sub
