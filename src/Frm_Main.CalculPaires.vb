@@ -18,7 +18,7 @@ Partial Public Class Frm_Main
     ''' <remarks></remarks>
     Private Sub MultiplierPar50ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultiplierPar50ToolStripMenuItem.Click
 
-        sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+        MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -79,7 +79,7 @@ Partial Public Class Frm_Main
     ''' <remarks></remarks>
     Private Sub DiviserPar5ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiviserPar5ToolStripMenuItem.Click
 
-        sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+        MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -146,7 +146,7 @@ Partial Public Class Frm_Main
     ''' <remarks></remarks>
     Private Sub DiviserPar20ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiviserPar20ToolStripMenuItem.Click
 
-        sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+        MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -215,7 +215,7 @@ Partial Public Class Frm_Main
     ''' <remarks></remarks>
     Private Sub DiviserPar50ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiviserPar50ToolStripMenuItem.Click
 
-        sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+        MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -285,7 +285,7 @@ Partial Public Class Frm_Main
     ''' <remarks></remarks>
     Private Sub MultiplierPar1112ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultiplierPar1112ToolStripMenuItem.Click
 
-        sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+        MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True

@@ -34,10 +34,10 @@ Partial Public Class Frm_Main
         End If
     End Sub
     ''' <summary>
-    ''' sMenuClique must be set before this runs, since the stored item is clicked again.
+    ''' MenuClique must be set before this runs, since the stored item is clicked again.
     ''' </summary>
     Private Sub Menu_Click(sender As Object, e As EventArgs)
-        sMenuClique.PerformClick()
+        MenuClique.PerformClick()
     End Sub
     Private Sub Nettoyer()
         NbDigitsInDecimalPart = 0
@@ -149,7 +149,7 @@ Partial Public Class Frm_Main
         Return (max >= min + ecart)
     End Function
 
-    Private Sub TableLayoutPanel1_CellPaint1(sender As Object, e As TableLayoutCellPaintEventArgs) Handles TableLayoutPanel1.CellPaint
+    Private Sub TableLayoutPanel1_CellPaint(sender As Object, e As TableLayoutCellPaintEventArgs) Handles TableLayoutPanel1.CellPaint
         For Each ctrl As Control In TableLayoutPanel1.Controls
 
             ' Even rows are Thistle and odd rows are Khaki. Every control is recoloured on each

@@ -24,7 +24,7 @@ Partial Public Class Frm_Main
         Me.Dispose()
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Frm_Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LabelArdoise.Text = "Choisis dans les menus ce que tu souhaites travailler. Je te conseille de noter tes résultats sur la feuille de compétences que tu auras préalablement imprimée. Elle te permettra de conserver une trace de tes progrès."
         ' The title shows the assembly version from the application info.
         Me.Text = $"Calcul Mental Pro -- Version {My.Application.Info.Version.ToString} --"
@@ -52,7 +52,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Ajouter1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Ajouter1ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -72,7 +72,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub UnNombrePairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UnNombrePairToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -125,7 +125,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub UnNombreImpairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UnNombreImpairToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -166,7 +166,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub UnNombreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UnNombreToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -185,7 +185,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub UnMultipleDe5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UnMultipleDe5ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -231,7 +231,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub UnNombreToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles UnNombreToolStripMenuItem1.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -247,7 +247,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Ajouter10ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Ajouter10ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -263,7 +263,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Ajouter100ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Ajouter100ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -279,7 +279,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04aToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04aToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -293,7 +293,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04bToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04bToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -307,7 +307,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04cToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04cToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -321,7 +321,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04dToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04dToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -335,7 +335,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04eToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04eToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -349,7 +349,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04fToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04fToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -363,7 +363,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04gToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04gToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -377,7 +377,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04hToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04hToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -391,7 +391,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04iToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04iToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -405,7 +405,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca04jToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2ca04jToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -419,7 +419,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub CalculerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CalculerToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -433,7 +433,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Calculer20037ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Calculer20037ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -472,7 +472,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Calculer2050ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Calculer2050ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -512,7 +512,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Calculer200500ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Calculer200500ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -549,7 +549,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub AB10ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AB10ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True

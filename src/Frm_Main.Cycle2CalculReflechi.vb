@@ -12,7 +12,7 @@ Partial Public Class Frm_Main
 #Region "Evènements"
 
     Private Sub C2cr02eToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr02eToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -60,7 +60,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr02fToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr02fToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -108,7 +108,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr02gToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr02gToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -148,7 +148,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub AdditionsSansRetenuesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AdditionsSansRetenuesToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -189,7 +189,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub AddtionsAvecRetenuesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddtionsAvecRetenuesToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -206,7 +206,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr03cToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr03cToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -265,7 +265,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr03dToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr03dToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -314,7 +314,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub EcartsEntre2Nombres100ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EcartsEntre2Nombres100ToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -361,7 +361,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub EcartsEntre2Nombres1000ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EcartsEntre2Nombres1000ToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -408,7 +408,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr05aToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr05aToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -451,7 +451,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr05bToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr05bToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -510,7 +510,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr05cToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C2cr05cToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -575,7 +575,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Doubles50ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Doubles50ToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -611,7 +611,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub NombresPairsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NombresPairsToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True

@@ -5,7 +5,7 @@ Partial Public Class Frm_Main
 
 #Region "Calculer des compléments Personnes"
     Private Sub C2ca09dToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ca09dToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -26,8 +26,8 @@ Partial Public Class Frm_Main
         CalculerPairQuestionReponse(0, 99, True, "+", 100, 100, False, 2)
     End Sub
 
-    Private Sub ÀLaDizaineSupérieureToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DizaineSupérieureToolStripMenuItem.Click
-        sMenuClique = sender
+    Private Sub DizaineSupérieureToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DizaineSupérieureToolStripMenuItem.Click
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -90,7 +90,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca09fToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ca09fToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -136,7 +136,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2ca09gToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ca09gToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -184,7 +184,7 @@ Partial Public Class Frm_Main
 
 #Region "Calculer des compléments"
     Private Sub De50À70IlYAToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles De50À70IlYAToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -236,7 +236,7 @@ Partial Public Class Frm_Main
 
 #Region "Double et Moitié"
     Private Sub Double10ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Double10ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -278,7 +278,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Double1000ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -331,7 +331,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub TableDu2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TableDu2ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -353,7 +353,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub TableX5ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TableX5ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -375,7 +375,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub MultiplieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultiplieToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -397,7 +397,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub MultiplierPar100ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultiplierPar100ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -419,7 +419,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Moitié10ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Moitié10ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -463,7 +463,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Moitié100ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -507,7 +507,7 @@ Partial Public Class Frm_Main
 
 #Region "Addition et soustraction de nombres à 1 chiffre"
     Private Sub Ajouter7À98ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ajouter7À98ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -529,7 +529,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Ajouter5À236ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ajouter5À236ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -552,7 +552,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Enlever7à98ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enlever7à98ToolStripMenuItem2.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -575,7 +575,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Enlever5à236ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enlever5à236ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -600,7 +600,7 @@ Partial Public Class Frm_Main
 
 #Region "Additionner et retrancher des dizaines entières"
     Private Sub C2cr02aToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2cr02aToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -647,7 +647,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr02bToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2cr02bToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -701,7 +701,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr02cToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2cr02cToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -746,7 +746,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C2cr02dToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2cr02dToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True

@@ -13,7 +13,7 @@ Partial Public Class Frm_Main
 
         ' DirectCast throws InvalidCastException if the sender is not a ToolStripItem. The Handles
         ' clause ties this handler to one menu item.
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -89,9 +89,9 @@ Partial Public Class Frm_Main
     ''' Builds C2ca01b, take away 1, with adjustable bounds. The minimum is raised to 1, and if the
     ''' gap check fails the bounds fall back to 1 and 12.
     ''' </summary>
-    Private Sub Retrancher1ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RetrancherUnToolStripMenuItem.Click
+    Private Sub RetrancherUnToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RetrancherUnToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -155,7 +155,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub ÀUnNombrePairToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÀUnNombrePairToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -231,7 +231,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub ÀUnNombreImpairToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÀUnNombreImpairToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -304,7 +304,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub ÀUnNombreToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÀUnNombreToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -362,7 +362,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub ÀUnMultipleDe5ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÀUnMultipleDe5ToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -439,7 +439,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub ÀUnNombreToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ÀUnNombreToolStripMenuItem1.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -495,7 +495,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub Retrancher10ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Retrancher10ToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -550,7 +550,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub Retrancher100ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Retrancher100ToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -605,7 +605,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub C2ca05cToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca05cToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -663,7 +663,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub C2ca05dToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca05dToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -719,7 +719,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub C2ca06eToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca06eToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -777,7 +777,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub C2ca06fToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca06fToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -841,7 +841,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub Décomposer10Avec5ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Décomposer10Avec5ToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -877,7 +877,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub Décomposer20Avec10ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Décomposer20Avec10ToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -911,7 +911,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub ComplémentsÀ10ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ComplémentsÀ10ToolStripMenuItem1.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -945,7 +945,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub ComplémentsÀ20ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ComplémentsÀ20ToolStripMenuItem1.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué
@@ -979,7 +979,7 @@ Partial Public Class Frm_Main
     ''' </summary>
     Private Sub C2ca09cToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C2ca09cToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
+        MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString 'on affiche le texte du menu cliqué

@@ -2,7 +2,7 @@ Partial Public Class Frm_Main
 	Inherits System.Windows.Forms.Form
 
 	Private Sub NombreEntiersDeDizainesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NombreEntiersDeDizainesToolStripMenuItem.Click
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		' For a ToolStripItem, ToString returns its Text, so the label shows the menu caption.
 		LabelMenuClique.Text = sender.ToString()
@@ -63,7 +63,7 @@ Partial Public Class Frm_Main
 	Private Sub C3ca01aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca01aToolStripMenuItem.Click
 	'C3ca01a
 
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -85,7 +85,7 @@ Partial Public Class Frm_Main
 
 	Private Sub C3ca02aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02aToolStripMenuItem.Click
 	'C3ca02a
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -127,7 +127,7 @@ Partial Public Class Frm_Main
 	End Sub
 	Private Sub C3ca02bToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02bToolStripMenuItem.Click
 	'C3ca02b
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -169,7 +169,7 @@ Partial Public Class Frm_Main
 	Private Sub C3ca02cToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02cToolStripMenuItem.Click
 	'C3ca02c
 
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -216,7 +216,7 @@ Partial Public Class Frm_Main
 	Private Sub C3ca03aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca03aToolStripMenuItem.Click
 	'C3ca03a
 
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -256,7 +256,7 @@ Partial Public Class Frm_Main
 	End Sub
 	Private Sub C3ca03bToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca03bToolStripMenuItem.Click
 	'C3ca03b
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -299,7 +299,7 @@ Partial Public Class Frm_Main
 	Private Sub C3ca04aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04aToolStripMenuItem.Click
 	'C3ca04a
 
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -353,7 +353,7 @@ Partial Public Class Frm_Main
 	Private Sub C3ca04bToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04bToolStripMenuItem.Click
 	'C3ca04b
 
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -404,7 +404,7 @@ Partial Public Class Frm_Main
 	Private Sub C3ca04cToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04cToolStripMenuItem.Click
 	'C3ca04c
 	
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -456,7 +456,7 @@ Partial Public Class Frm_Main
 	Private Sub C3ca04dToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04dToolStripMenuItem.Click
 	'C3ca04d
 
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -506,7 +506,7 @@ Partial Public Class Frm_Main
 	Private Sub C3ca04eToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04eToolStripMenuItem.Click
 	'C3ca04e
 
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true
@@ -535,7 +535,7 @@ Partial Public Class Frm_Main
 	Private Sub C3ca04fToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca04fToolStripMenuItem.Click
 	'C3ca04f
 		
-		sMenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
+		MenuClique = CType(sender, System.Windows.Forms.ToolStripItem)
 		AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 		LabelMenuClique.Text = sender.ToString()
 		ButtonGenerer.Visible = true

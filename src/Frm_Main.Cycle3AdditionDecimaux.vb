@@ -6,7 +6,7 @@ Partial Public Class Frm_Main
 
     Private Sub C3ca04gToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca04gToolStripMenuItem.Click
         ' Menu Addition - Ajouter un nombre entier (inférieur à dix) de centaines à un nombre quelconque, dans des cas avec retenue.
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -73,7 +73,7 @@ Partial Public Class Frm_Main
 
     Private Sub C3ca04hToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca04hToolStripMenuItem.Click
         ' Menu Addition - Ajouter un nombre entier (inférieur à dix) de milliers à un nombre quelconque, dans des cas avec retenue.
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -127,7 +127,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub MultiplesDe25ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MultiplesDe25ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -195,7 +195,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub MultiplesDe250ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MultiplesDe250ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -261,7 +261,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C3ca08aToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca08aToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -322,7 +322,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C3ca08bToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca08bToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -385,7 +385,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C3ca09ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca09ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -447,7 +447,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C3ca10ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca10ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -506,7 +506,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C3ca11ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles C3ca11ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -596,7 +596,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Retrancher10ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles Retrancher10ToolStripMenuItem1.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -642,7 +642,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Retrancher100ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles Retrancher100ToolStripMenuItem1.Click
-        sMenuClique = sender
+        MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True

@@ -8,7 +8,7 @@ Partial Public Class Frm_Main
 #Region "Calcul : Addition, soustraction, décimal, complément"
 
     Private Sub SommeDentiersÀ2ChiffresToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SommeDentiersÀ2ChiffresToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         ' ToolStripItem.ToString returns the item's text, which becomes the heading of the
@@ -69,7 +69,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub DifférenceDentiersÀ2ChiffresToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DifférenceDentiersÀ2ChiffresToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString
@@ -119,7 +119,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub SommeDeDécimauxToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SommeDeDécimauxToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString
@@ -183,7 +183,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub DifférenceDeDécimauxToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DifférenceDeDécimauxToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString
@@ -256,7 +256,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub C3cr05ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles C3cr05ToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString
@@ -331,7 +331,7 @@ Partial Public Class Frm_Main
 #Region "Définir un nombre double, moitié"
 
     Private Sub Double100ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Double100ToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString
@@ -387,7 +387,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub Moitié100ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Moitié100ToolStripMenuItem1.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString
@@ -456,7 +456,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub QuadrupleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles QuadrupleToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString
@@ -512,7 +512,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub QuartToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles QuartToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString
@@ -583,7 +583,7 @@ Partial Public Class Frm_Main
 #Region "Calculer multiplication, division par 5, 20"
 
     Private Sub MultiplierPar5ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MultiplierPar5ToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString
@@ -631,7 +631,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub MultiplierPar20ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MultiplierPar20ToolStripMenuItem.Click
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
 
         LabelMenuClique.Text = sender.ToString

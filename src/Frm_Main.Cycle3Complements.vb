@@ -11,7 +11,7 @@ Partial Public Class Frm_Main
 
 		Private Sub C3ca02gToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02gToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -72,7 +72,7 @@ Partial Public Class Frm_Main
 
 		Private Sub C3ca02hToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02hToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -125,7 +125,7 @@ Partial Public Class Frm_Main
 
 		Private Sub C3ca02iToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca02iToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -177,7 +177,7 @@ Partial Public Class Frm_Main
 
 		Private Sub À270ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles À270ToolStripMenuItem1.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -233,7 +233,7 @@ Partial Public Class Frm_Main
 
 		Private Sub À2037ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles À2037ToolStripMenuItem1.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -285,7 +285,7 @@ Partial Public Class Frm_Main
 
 		Private Sub C3ca05ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca05ToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -337,7 +337,7 @@ Partial Public Class Frm_Main
 
 		Private Sub C3ca06aToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca06aToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -392,7 +392,7 @@ Partial Public Class Frm_Main
 
 		Private Sub C3ca06bToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles C3ca06bToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -425,7 +425,7 @@ Partial Public Class Frm_Main
 				' As with the tens version, Droite's drawn values are discarded and every entry is
 				' replaced. For 1 360 + ? = 1 400 the stored answer is 40.
 				LaListeDesQuestionGauche(i) = LaListeDesQuestionGauche(i) * 10
-				LaListeDesQuestionDroite(i) = Utility.FindDCentaineSup(LaListeDesQuestionGauche(i))
+				LaListeDesQuestionDroite(i) = Utility.FindCentaineSup(LaListeDesQuestionGauche(i))
 				LaListeDesSolutions.Add(LaListeDesQuestionDroite(i) - LaListeDesQuestionGauche(i))
 				i = i - 1
 			Loop While i >= 0
@@ -449,7 +449,7 @@ Partial Public Class Frm_Main
 
 		Private Sub X8ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles X8ToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -505,7 +505,7 @@ Partial Public Class Frm_Main
 
 		Private Sub NX10ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles nx10ToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -537,7 +537,7 @@ Partial Public Class Frm_Main
 
 		Private Sub NX100ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles nx100ToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -567,7 +567,7 @@ Partial Public Class Frm_Main
 
 		Private Sub NX1000ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles nx1000ToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -596,7 +596,7 @@ Partial Public Class Frm_Main
 
 		Private Sub X4ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles X4ToolStripMenuItem.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 
@@ -652,7 +652,7 @@ Partial Public Class Frm_Main
 
 		Private Sub X8ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles X8ToolStripMenuItem1.Click
 
-			sMenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
+			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
 			LabelMenuClique.Text = sender.ToString()
 

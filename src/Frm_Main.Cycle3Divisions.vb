@@ -9,7 +9,7 @@ Partial Public Class Frm_Main
 
     Private Sub NbresRepèresToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NbresRepèresToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         ' ToolStripItem.ToString returns the item's Text, so the label shows the menu caption.
         LabelMenuClique.Text = sender.ToString
@@ -158,7 +158,7 @@ Partial Public Class Frm_Main
 
     Private Sub C3ca18dToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca18dToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -232,7 +232,7 @@ Partial Public Class Frm_Main
 
     Private Sub C3ca18eToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca18eToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -294,7 +294,7 @@ Partial Public Class Frm_Main
 
     Private Sub C3ca18fToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca18fToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -358,7 +358,7 @@ Partial Public Class Frm_Main
     '#################################################################
     Private Sub C3cr01aToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr01aToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -414,7 +414,7 @@ Partial Public Class Frm_Main
 
     Private Sub C3cr01bToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr01bToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -466,7 +466,7 @@ Partial Public Class Frm_Main
 
     Private Sub C3cr02aToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr02aToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -515,7 +515,7 @@ Partial Public Class Frm_Main
 
     Private Sub C3cr02bToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr02bToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -597,7 +597,7 @@ Partial Public Class Frm_Main
 
     Private Sub C3cr02cToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3cr02cToolStripMenuItem.Click
 
-        sMenuClique = DirectCast(sender, ToolStripItem)
+        MenuClique = DirectCast(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True

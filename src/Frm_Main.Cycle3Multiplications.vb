@@ -10,7 +10,7 @@ Partial Public Class Frm_Main
     '***********************************************************************************
 
     Private Sub X30ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X30ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
@@ -74,7 +74,7 @@ Partial Public Class Frm_Main
     ''' current bounds and stores each value times 10 as its solution.
     ''' </summary>
     Private Sub X10ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X10ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
@@ -144,7 +144,7 @@ Partial Public Class Frm_Main
     ''' Multiply-by-100 drill, built like the multiply-by-10 one with a lower cap on max.
     ''' </summary>
     Private Sub X100ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X100ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -204,7 +204,7 @@ Partial Public Class Frm_Main
     ''' Multiply-by-1 000 drill, built like the multiply-by-10 one with a cap of 99 on max.
     ''' </summary>
     Private Sub X1000ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X1000ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -266,7 +266,7 @@ Partial Public Class Frm_Main
     ''' statements and answers instead of using min and max.
     ''' </summary>
     Private Sub X1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X1ToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -358,7 +358,7 @@ Partial Public Class Frm_Main
     '***********************************************************************************
 
     Private Sub C3ca15dToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca15dToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -397,7 +397,7 @@ Partial Public Class Frm_Main
     ''' Division of integers by 100, answered with two decimal places.
     ''' </summary>
     Private Sub C3ca15eToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca15eToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -433,7 +433,7 @@ Partial Public Class Frm_Main
     ''' Division of integers by 1 000, answered with three decimal places.
     ''' </summary>
     Private Sub C3ca15fToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca15fToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -469,7 +469,7 @@ Partial Public Class Frm_Main
     ''' Quotients like 120 ÷ 4, whose answer is always a multiple of 10.
     ''' </summary>
     Private Sub C3ca16dToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16dToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -533,7 +533,7 @@ Partial Public Class Frm_Main
     ''' random factor.
     ''' </summary>
     Private Sub C3ca16eToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16eToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -595,7 +595,7 @@ Partial Public Class Frm_Main
     ''' Quotients like 3 200 ÷ 8, with a dividend of at least 1 000 and a whole-number answer.
     ''' </summary>
     Private Sub C3ca16fToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16fToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -662,7 +662,7 @@ Partial Public Class Frm_Main
     ''' is scaled by 100.
     ''' </summary>
     Private Sub C3ca16gToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16gToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 
@@ -728,7 +728,7 @@ Partial Public Class Frm_Main
     ''' Quotients like 600 ÷ 20, where the answer is ten times the random factor.
     ''' </summary>
     Private Sub C3ca16hToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ca16hToolStripMenuItem.Click
-        sMenuClique = sender
+        MenuClique = sender
 
         AddHandler Me.ButtonGenerer.Click, New System.EventHandler(AddressOf Menu_Click)
 

@@ -11,7 +11,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     '============================================================= Soustraction =====================================================
 
     Private Sub Retrancher1000ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Retrancher1000ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -60,7 +60,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
     Private Sub C3ca03cToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca03cToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -97,7 +97,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
     Private Sub C3ca03dToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca03dToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -134,7 +134,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
 
 
     Private Sub C3ca04iToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca04iToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -176,7 +176,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
     Private Sub C3ca04jToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca04jToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -213,7 +213,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
     Private Sub C3ca04kToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca04kToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -250,7 +250,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
     Private Sub C3ca04lToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca04lToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -290,7 +290,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
 
 
     Private Sub N7ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles N7ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -325,7 +325,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
     Private Sub N70ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles N70ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -363,7 +363,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
     Private Sub N700ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles N700ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -399,7 +399,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     End Sub
 
     Private Sub N7000ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles N7000ToolStripMenuItem.Click
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True
@@ -438,7 +438,7 @@ Partial Public Class Frm_Main 'There is a lot of code. But the code's interface 
     Private Sub C3ca01bToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C3ca01bToolStripMenuItem.Click
         ' The clicked item is kept so that Menu_Click can rebuild questions of this same type when
         ' ButtonGenerer is pressed.
-        sMenuClique = CType(sender, ToolStripItem)
+        MenuClique = CType(sender, ToolStripItem)
         AddHandler ButtonGenerer.Click, AddressOf Me.Menu_Click
         LabelMenuClique.Text = sender.ToString
         ButtonGenerer.Visible = True

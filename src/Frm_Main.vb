@@ -9,7 +9,7 @@ Partial Public Class Frm_Main
     ''' member before the first menu click raises a NullReferenceException. It is typed as
     ''' ToolStripItem, the common base, so any kind of menu entry can be kept here.
     ''' </summary>
-    Dim sMenuClique As ToolStripItem
+    Dim MenuClique As ToolStripItem
 #End Region
 
 #Region "Variables Déclarées"

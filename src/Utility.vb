@@ -115,7 +115,7 @@ Public Class Utility
             ' Keeps a number only when its digit at position PlaceDuZero, counted from the right
             ' with 1 as the units, is not 0. For example, 305 is kept for position 1 and rejected
             ' for position 2. A position beyond the number's length throws.
-            If (Unique = False OrElse (Not LeTab.Contains(LeNbre))) And YaTilUnZeroIci(LeNbre, PlaceDuZero) Then LeTab.Add(LeNbre)
+            If (Unique = False OrElse (Not LeTab.Contains(LeNbre))) And PasDeZeroIci(LeNbre, PlaceDuZero) Then LeTab.Add(LeNbre)
         Loop While (LeTab.Count <> HowMany)
 
         Return LeTab
@@ -239,13 +239,13 @@ Public Class Utility
     ''' Shuffles the given array in place and returns that same array.
     ''' </summary>
     Public Shared Function Shuffle(ByVal order() As Integer) As Integer()
-        Dim temp As Integer, Diddle As Integer
+        Dim temp As Integer, ndx As Integer
         Dim last As Integer = order.Length - 1
         For i As Integer = 0 To last
             temp = order(i)
-            Diddle = RndGen.Next(i, last + 1)
-            order(i) = order(Diddle)
-            order(Diddle) = temp
+            ndx = RndGen.Next(i, last + 1)
+            order(i) = order(ndx)
+            order(ndx) = temp
         Next
 
         Return order
@@ -297,9 +297,9 @@ Public Class Utility
     ''' <summary>
     ''' Returns True when the digit at pos, counted from the right, is not zero.
     ''' </summary>
-    Public Shared Function YaTilUnZeroIci(nbre As Integer, pos As Integer) As Boolean
-        Dim nbreAvecEspace As String = RemoveWhiteSpace(CStr(nbre))
-        Return (nbreAvecEspace.Substring(Len(nbreAvecEspace) - pos, 1) <> "0")
+    Public Shared Function PasDeZeroIci(nbre As Integer, pos As Integer) As Boolean
+        Dim nbreSansEspace As String = RemoveWhiteSpace(CStr(nbre))
+        Return (nbreSansEspace.Substring(Len(nbreSansEspace) - pos, 1) <> "0")
     End Function
 
     ''' <summary>
@@ -310,7 +310,7 @@ Public Class Utility
         Return ((LeNbre \ 10) + 1) * 10
     End Function
 
-    Public Shared Function FindDCentaineSup(ByVal LeNbre As Integer) As Integer
+    Public Shared Function FindCentaineSup(ByVal LeNbre As Integer) As Integer
         Return ((LeNbre \ 100) + 1) * 100
     End Function
 
