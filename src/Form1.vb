@@ -39,10 +39,7 @@ Public Class Form1
         ' only where the comma is the decimal separator.
         If Not String.IsNullOrEmpty(TextBoxNumber.Text) And IsNumeric(TextBoxNumber.Text) Then
 
-            Dim result As New Integer
-            result = Utility.NbDigits(CDbl(TextBoxNumber.Text))
-
-            LabelDigits.Text = "Nombre de chiffres = " & result.ToString
+            LabelDigits.Text = "Nombre de chiffres = " & Utility.NbDigits(CDbl(TextBoxNumber.Text)).ToString
 
             ' CInt rounds halves to the even neighbour: 2.5 gives 2 and 3.5 gives 4. Values
             ' outside the Integer range leave the box empty.

@@ -106,7 +106,7 @@ Partial Public Class Frm_Main
         ' reverse of the question order. Its first entry belongs to the tenth question, and
         ' anything comparing typed answers with solutions must pair them the same way.
         For J As Integer = 9 To 0 Step -1
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche.Item(J) + 2))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche.Item(J) + 2)
         Next
         Dim I As Integer = 0
         ' Questions go to the labels in the order of the Controls collection, counting only Label
@@ -153,7 +153,7 @@ Partial Public Class Frm_Main
         End If
         ' As above, solutions are stored from the tenth question back to the first.
         For J As Integer = 9 To 0 Step -1
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche.Item(J) + 2))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche.Item(J) + 2)
         Next
         Dim I As Integer = 0
         For Each MyControl As Control In TableLayoutPanel1.Controls
@@ -217,8 +217,7 @@ Partial Public Class Frm_Main
         For J As Integer = 9 To 0 Step -1
             ' Each solution adds the right operand to the left one at the same index. For example,
             ' 15 + 5 gives 20.
-            Dim Soluce As Integer = LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J)
-            LaListeDesSolutions.Add(CDbl(Soluce))
+            LaListeDesSolutions.Add(LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J))
         Next
         Dim I As Integer = 0
         For Each MyControl As Control In TableLayoutPanel1.Controls
@@ -458,8 +457,7 @@ Partial Public Class Frm_Main
             ' so the labels show the scaled value. For example, 3 becomes 300, and with a right
             ' operand of 47 the solution is 347.
             LaListeDesQuestionGauche.Item(J) = LaListeDesQuestionGauche.Item(J) * 100
-            Dim Soluce As Integer = LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J)
-            LaListeDesSolutions.Add(CDbl(Soluce))
+            LaListeDesSolutions.Add(LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J))
         Next
         Dim I As Integer = 0
         For Each MyControl As Control In TableLayoutPanel1.Controls
@@ -493,13 +491,11 @@ Partial Public Class Frm_Main
         ' Solutions are stored from the tenth question back to the first, like the other
         ' exercises.
         For J As Integer = 9 To 0 Step -1
-            Dim Soluce As Integer
             ' Both operands are scaled to tens before summing. For example, digits 2 and 5 give 20
             ' + 50 = 70.
             LaListeDesQuestionGauche.Item(J) = LaListeDesQuestionGauche.Item(J) * 10
             LaListeDesQuestionDroite.Item(J) = LaListeDesQuestionDroite.Item(J) * 10
-            Soluce = LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J)
-            LaListeDesSolutions.Add(CDbl(Soluce))
+            LaListeDesSolutions.Add(LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J))
         Next
         Dim I As Integer = 0
         For Each MyControl As Control In TableLayoutPanel1.Controls
@@ -535,8 +531,7 @@ Partial Public Class Frm_Main
             ' give 200 + 500 = 700.
             LaListeDesQuestionGauche.Item(J) = LaListeDesQuestionGauche.Item(J) * 100
             LaListeDesQuestionDroite.Item(J) = LaListeDesQuestionDroite.Item(J) * 100
-            Dim Soluce As Integer = LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J)
-            LaListeDesSolutions.Add(CDbl(Soluce))
+            LaListeDesSolutions.Add(LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J))
         Next
         Dim I As Integer = 0
         For Each MyControl As Control In TableLayoutPanel1.Controls
@@ -580,8 +575,7 @@ Partial Public Class Frm_Main
             ' 7 the bound is 3, so the pair adds up to at most 10 as long as GenNbreEntier keeps
             ' within its bounds. A left operand of 10 leaves a bound of 0.
             LaListeDesQuestionDroite.Item(J) = GenNbreEntier(0, 10 - LaListeDesQuestionGauche.Item(J))
-            Dim Soluce As Integer = LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J)
-            LaListeDesSolutions.Add(CDbl(Soluce))
+            LaListeDesSolutions.Add(LaListeDesQuestionDroite.Item(J) + LaListeDesQuestionGauche.Item(J))
         Next
         Dim I As Integer = 0
         For Each MyControl As Control In TableLayoutPanel1.Controls

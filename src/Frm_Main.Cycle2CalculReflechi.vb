@@ -493,7 +493,7 @@ Partial Public Class Frm_Main
                 ' Random.Next excludes its upper bound, so this picks 0, 1 or 2. Only the display
                 ' order of the three terms changes, and each label draws its own order. The stored
                 ' answer is the same sum whatever the order.
-                Select Case CInt(Int(Utility.RndGen.Next(0, 3)))
+                Select Case Utility.RndGen.Next(0, 3)
                     Case 0
                         ctrl1.Text = LaListeDesQuestionGauche(compteur).ToString & " + " & LaListeDesQuestionCentrale.Item(compteur).ToString & " + " & LaListeDesQuestionDroite.Item(compteur).ToString & " ="
                     Case 1
@@ -556,7 +556,7 @@ Partial Public Class Frm_Main
             If TypeOf ctrl1 Is Label Then
                 ' This picks 0 to 3, one of four display orders. The answer does not depend on the
                 ' order.
-                Select Case CInt(Int(Utility.RndGen.Next(0, 4)))
+                Select Case Utility.RndGen.Next(0, 4)
                     Case 0
                         ctrl1.Text = LaListeDesQuestionGauche(compteur).ToString & " + " & LaListeDesQuestionCentrale.Item(compteur).ToString & " + " & LaListeDesQuestionDroite.Item(compteur).ToString & " + " & LaListeDesQuestionCentrale2.Item(compteur).ToString & " ="
                     Case 1

@@ -61,7 +61,7 @@ Partial Public Class Frm_Main
             ' Answers are appended, not assigned, so the list must be empty before this loop or
             ' these ten answers land after older ones. The answer is left minus right, e.g. 9 = 6
             ' + ? gives 3.
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind)))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind))
         Next
 
         'Ecrire toutes les questions dans la fenêtre
@@ -206,7 +206,7 @@ Partial Public Class Frm_Main
         'calcul des réponses
         For ind As Integer = 9 To 0 Step -1
             ' The answer is the left number minus 2, e.g. 18 - 2 gives 16.
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche(ind) - 2))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche(ind) - 2)
         Next
 
         'Ecrire toutes les questions dans la fenêtre
@@ -278,7 +278,7 @@ Partial Public Class Frm_Main
         'calcul des réponses
         For ind As Integer = 9 To 0 Step -1
             ' Odd left numbers give odd answers, e.g. 13 - 2 gives 11.
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche(ind) - 2))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche(ind) - 2)
         Next
 
         'Ecrire toutes les questions dans la fenêtre
@@ -413,7 +413,7 @@ Partial Public Class Frm_Main
         'calcul des réponses
         For ind As Integer = 9 To 0 Step -1
             ' E.g. 55 - 5 gives 50.
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche(ind) - 5))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche(ind) - 5)
         Next
 
         'Ecrire toutes les questions dans la fenêtre
@@ -639,7 +639,7 @@ Partial Public Class Frm_Main
             LaListeDesQuestionGauche(ind) = LaListeDesQuestionGauche(ind) * 10 + LaListeDesQuestionDroite(ind)
             ' The answer equals the tens times 10, since the units were added to the left number
             ' only.
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind)))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind))
         Next
 
         'Ecrire toutes les questions dans la fenêtre
@@ -695,7 +695,7 @@ Partial Public Class Frm_Main
             ' E.g. hundreds 2 and 37 give 237 - 37, answer 200. A hundreds value of 0 gives a
             ' question such as 37 - 37 with answer 0.
             LaListeDesQuestionGauche(ind) = LaListeDesQuestionGauche(ind) * 100 + LaListeDesQuestionDroite(ind)
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind)))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind))
         Next
 
         'Ecrire toutes les questions dans la fenêtre
@@ -754,7 +754,7 @@ Partial Public Class Frm_Main
             LaListeDesQuestionGauche(ind) = LaListeDesQuestionGauche(ind) * 10
             LaListeDesQuestionDroite(ind) = LaListeDesQuestionDroite(ind) * 10
             ' Both sides are scaled before the difference, so the answer is a multiple of 10.
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind)))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind))
         Next
 
         'Ecrire toutes les questions dans la fenêtre
@@ -810,7 +810,7 @@ Partial Public Class Frm_Main
             LaListeDesQuestionGauche(ind) = LaListeDesQuestionGauche(ind) * 100
             LaListeDesQuestionDroite(ind) = LaListeDesQuestionDroite(ind) * 100
             ' Both sides are scaled before the difference, so the answer is a multiple of 100.
-            LaListeDesSolutions.Add(CDbl(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind)))
+            LaListeDesSolutions.Add(LaListeDesQuestionGauche(ind) - LaListeDesQuestionDroite(ind))
         Next
 
         'Ecrire toutes les questions dans la fenêtre
@@ -1009,7 +1009,7 @@ Partial Public Class Frm_Main
             ' Scaling after the sort keeps the descending order. E.g. 3 becomes 30, answer 70; a
             ' drawn 0 gives 0 + ? = 100 with answer 100.
             LaListeDesQuestionGauche(ind) = LaListeDesQuestionGauche(ind) * 10
-            LaListeDesSolutions.Add(CDbl(100 - LaListeDesQuestionGauche(ind)))
+            LaListeDesSolutions.Add(100 - LaListeDesQuestionGauche(ind))
         Next
 
         'Ecrire toutes les questions dans la fenêtre

@@ -575,7 +575,7 @@ Partial Public Class Frm_Main
                 ' Random.Next excludes its upper bound, so this picks 0, 1 or 2, one case each.
                 ' Only case 0 puts the middle term between the pair. Because addition is
                 ' commutative, the stored answer fits every order.
-                Select Case Int(Utility.RndGen.Next(0, 3))
+                Select Case Utility.RndGen.Next(0, 3)
                     Case 0
                         MyControl.Text = FormatNumber(Me.LaListeDesQuestionGauche(inc), 0, True, False, True).ToString & " + " & FormatNumber(Milieu.Item(inc), 0, True, False, True).ToString & " + " & FormatNumber(Me.LaListeDesQuestionDroite(inc), 0, True, False, True).ToString & " ="
 
@@ -663,7 +663,7 @@ Partial Public Class Frm_Main
             If TypeOf MyControl Is System.Windows.Forms.Label Then
                 ' Next(0, 4) gives 0 to 3, one layout each. All four terms appear in every layout,
                 ' so the answer computed in the loop above holds for each.
-                Select Case Int(Utility.RndGen.Next(0, 4))
+                Select Case Utility.RndGen.Next(0, 4)
 
                     Case 0
                         MyControl.Text = FormatNumber(Me.LaListeDesQuestionGauche(inc), 0, True, False, True).ToString & " + " & FormatNumber(ML0(inc), 0, True, False, True).ToString & " + " & FormatNumber(Me.LaListeDesQuestionDroite(inc), 0, True, False, True).ToString & " + " & FormatNumber(ML1(inc), 0, True, False, True).ToString & " ="

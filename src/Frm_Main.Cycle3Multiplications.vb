@@ -518,7 +518,7 @@ Partial Public Class Frm_Main
             If TypeOf ctrl Is Label Then        'Si c’est bien un Label
                 ' Zero decimal places and the culture's group separator, so a dividend shows as 3
                 ' 200 under a French culture.
-                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ="
+                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ="
                 z += 1                          'Passer à l’index bungl suivant
             End If
         Next
@@ -581,7 +581,7 @@ Partial Public Class Frm_Main
         Dim z As Integer = 0                        'Initialiser le compteur 
         For Each ctrl As Control In TableLayoutPanel1.Controls   'Parcourir tous les controls du TableLayoutPanel
             If TypeOf ctrl Is Label Then        'Si c’est bien un Label
-                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ="
+                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ="
                 z += 1                          'Passer à l’index bungl suivant
             End If
         Next
@@ -647,7 +647,7 @@ Partial Public Class Frm_Main
         Dim z As Integer = 0                        'Initialiser le compteur 
         For Each ctrl As Control In TableLayoutPanel1.Controls   'Parcourir tous les controls du TableLayoutPanel
             If TypeOf ctrl Is Label Then        'Si c’est bien un Label
-                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ="
+                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ="
                 z += 1                          'Passer à l’index bungl suivant
             End If
         Next
@@ -714,7 +714,7 @@ Partial Public Class Frm_Main
         Dim z As Integer = 0                        'Initialiser le compteur 
         For Each ctrl As Control In TableLayoutPanel1.Controls    'Parcourir tous les controls du TableLayoutPanel
             If TypeOf ctrl Is Label Then        'Si c’est bien un Label
-                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ="
+                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ="
                 z += 1                          'Passer à l’index bungl suivant
             End If
         Next
@@ -773,7 +773,7 @@ Partial Public Class Frm_Main
         Dim z As Integer = 0                        'Initialiser le compteur 
         For Each ctrl As Control In TableLayoutPanel1.Controls   'Parcourir tous les controls du TableLayoutPanel
             If TypeOf ctrl Is Label Then        'Si c’est bien un Label
-                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), CInt(NbDigitsInDecimalPart), TriState.True, TriState.False, TriState.True).ToString + " ="
+                ctrl.Text = FormatNumber(LaListeDesQuestionGauche(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ÷ " + FormatNumber(LaListeDesQuestionDroite(z), NbDigitsInDecimalPart, TriState.True, TriState.False, TriState.True).ToString + " ="
                 z += 1                          'Passer à l’index bungl suivant
             End If
         Next

@@ -16,7 +16,7 @@ Public Class Utility
         End Sub
 
         Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
-            Return If(Equals(x, y), 0, rnd.[Next](-1, 2))
+            Return If(Equals(x, y), 0, rnd.Next(-1, 2))
         End Function
     End Class
     
@@ -30,7 +30,7 @@ Public Class Utility
     Public Shared Function GenNbreEntier(ByVal low As Integer, ByVal high As Integer) As Integer
         ' Next excludes its upper bound, so high + 1 makes the range low..high inclusive. A high
         ' of Integer.MaxValue overflows.
-        Return Int(RndGen.Next(low, high + 1))
+        Return RndGen.Next(low, high + 1)
     End Function
 
     Public Shared Function GenNbreDeci(ByVal low As Integer, ByVal high As Integer) As Double
@@ -265,16 +265,13 @@ Public Class Utility
 
     Public Shared Sub Shuffle2(ByVal array() As Integer)
 
-        ' The shared generator, so calls in quick succession do not repeat the same order.
-        Dim RandomGen As Random = RndGen
-
         Dim n As Integer = array.Length
 
         While (n > 1)
 
             ' Fisher–Yates: k is drawn from 0..n-1 before n is decremented, so an element can stay
             ' in place.
-            Dim k As Integer = RandomGen.Next(n)
+            Dim k As Integer = RndGen.Next(n)
             n = n - 1
             Dim temp As Integer = array(n)
             array(n) = array(k)
