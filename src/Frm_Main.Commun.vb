@@ -95,9 +95,9 @@ Partial Public Class Frm_Main
         If CInt(ExtendedTextboxMin.Text) >= iBorneInf And CInt(ExtendedTextboxMax.Text) <= iBorneSup Then
             If CInt(ExtendedTextboxMin.Text) > CInt(ExtendedTextboxMax.Text) - iEcartEntreBornes Then
                 If sender Is ExtendedTextboxMax Then 'verifier si on test bien le focus sur le max et modifie donc le min
-                    ' If max minus the gap would fall below zero, both boxes are reset to the
+                    ' If max minus the gap would fall below iBorneInf, both boxes are reset to the
                     ' lowest allowed pair.
-                    If (CInt(ExtendedTextboxMax.Text) - iEcartEntreBornes) < 0 Then
+                    If (CInt(ExtendedTextboxMax.Text) - iEcartEntreBornes) < iBorneInf Then
                         ExtendedTextboxMin.Text = iBorneInf.ToString
                         ExtendedTextboxMax.Text = iBorneInf + iEcartEntreBornes
                     Else
