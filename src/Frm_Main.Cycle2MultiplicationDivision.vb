@@ -551,7 +551,7 @@ Partial Public Class Frm_Main
 
     End Sub
 
-    Private Sub Enlever7à98ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enlever7à98ToolStripMenuItem2.Click
+    Private Sub Enlever7à98ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enlever7à98ToolStripMenuItem.Click
         MenuClique = sender
         AddHandler ButtonGenerer.Click, AddressOf Menu_Click
         LabelMenuClique.Text = sender.ToString

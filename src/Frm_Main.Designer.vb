@@ -79,7 +79,7 @@ Partial Class Frm_Main
         Me.CalculRéfléchiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Ajouter7À98ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Ajouter5À236ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Enlever7à98ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Enlever7à98ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Enlever5à236ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.C2cr02aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.C2cr02bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -684,7 +684,7 @@ Partial Class Frm_Main
         '
         'CalculRéfléchiToolStripMenuItem
         '
-        Me.CalculRéfléchiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Ajouter7À98ToolStripMenuItem, Me.Ajouter5À236ToolStripMenuItem, Me.Enlever7à98ToolStripMenuItem2, Me.Enlever5à236ToolStripMenuItem, Me.C2cr02aToolStripMenuItem, Me.C2cr02bToolStripMenuItem, Me.C2cr02cToolStripMenuItem, Me.C2cr02dToolStripMenuItem, Me.C2cr02eToolStripMenuItem, Me.C2cr02fToolStripMenuItem, Me.C2cr02gToolStripMenuItem, Me.AdditionsSansRetenuesToolStripMenuItem, Me.AddtionsAvecRetenuesToolStripMenuItem, Me.SoustractionSansRetenueToolStripMenuItem, Me.EcartsEntre2Nombres100ToolStripMenuItem, Me.EcartsEntre2Nombres1000ToolStripMenuItem, Me.MariagesDeNombresToolStripMenuItem, Me.Doubles50ToolStripMenuItem, Me.Moitiés100ToolStripMenuItem})
+        Me.CalculRéfléchiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Ajouter7À98ToolStripMenuItem, Me.Ajouter5À236ToolStripMenuItem, Me.Enlever7à98ToolStripMenuItem, Me.Enlever5à236ToolStripMenuItem, Me.C2cr02aToolStripMenuItem, Me.C2cr02bToolStripMenuItem, Me.C2cr02cToolStripMenuItem, Me.C2cr02dToolStripMenuItem, Me.C2cr02eToolStripMenuItem, Me.C2cr02fToolStripMenuItem, Me.C2cr02gToolStripMenuItem, Me.AdditionsSansRetenuesToolStripMenuItem, Me.AddtionsAvecRetenuesToolStripMenuItem, Me.SoustractionSansRetenueToolStripMenuItem, Me.EcartsEntre2Nombres100ToolStripMenuItem, Me.EcartsEntre2Nombres1000ToolStripMenuItem, Me.MariagesDeNombresToolStripMenuItem, Me.Doubles50ToolStripMenuItem, Me.Moitiés100ToolStripMenuItem})
         Me.CalculRéfléchiToolStripMenuItem.Name = "CalculRéfléchiToolStripMenuItem"
         Me.CalculRéfléchiToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
         Me.CalculRéfléchiToolStripMenuItem.Text = "Calcul réfléchi"
@@ -701,11 +701,11 @@ Partial Class Frm_Main
         Me.Ajouter5À236ToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
         Me.Ajouter5À236ToolStripMenuItem.Text = "236 + 5"
         '
-        'Enlever7à98ToolStripMenuItem2
+        'Enlever7à98ToolStripMenuItem
         '
-        Me.Enlever7à98ToolStripMenuItem2.Name = "Enlever7à98ToolStripMenuItem2"
-        Me.Enlever7à98ToolStripMenuItem2.Size = New System.Drawing.Size(235, 22)
-        Me.Enlever7à98ToolStripMenuItem2.Text = "98 - 7"
+        Me.Enlever7à98ToolStripMenuItem.Name = "Enlever7à98ToolStripMenuItem"
+        Me.Enlever7à98ToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.Enlever7à98ToolStripMenuItem.Text = "98 - 7"
         '
         'Enlever5à236ToolStripMenuItem
         '
@@ -2152,7 +2152,7 @@ Partial Class Frm_Main
     Friend WithEvents C2ca05dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Friend WithEvents Calculer200500ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Enlever7à98ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Enlever7à98ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Enlever5à236ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MariagesDeNombresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents C2cr05aToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
