@@ -909,7 +909,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Builds C2ca09a, complements to 10, with fixed arguments.
     ''' </summary>
-    Private Sub ComplémentsÀ10ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ComplémentsÀ10ToolStripMenuItem1.Click
+    Private Sub ComplémentsÀ10ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ComplémentsÀ10ToolStripMenuItem.Click
 
         MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 
@@ -943,7 +943,7 @@ Partial Public Class Frm_Main
     ''' <summary>
     ''' Builds C2ca09b, complements to 20, with fixed arguments.
     ''' </summary>
-    Private Sub ComplémentsÀ20ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ComplémentsÀ20ToolStripMenuItem1.Click
+    Private Sub ComplémentsÀ20ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ComplémentsÀ20ToolStripMenuItem.Click
 
         MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem) ' mémorise le bouton cliqué
 

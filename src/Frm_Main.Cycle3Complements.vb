@@ -175,7 +175,7 @@ Partial Public Class Frm_Main
 
 #Region "Menu Comparer Ordonner"
 
-		Private Sub À270ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles À270ToolStripMenuItem1.Click
+		Private Sub À270ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles À270ToolStripMenuItem.Click
 
 			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse
@@ -231,7 +231,7 @@ Partial Public Class Frm_Main
 
 #Region "Menu Comparer Ordonner"
 
-		Private Sub À2037ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles À2037ToolStripMenuItem1.Click
+		Private Sub À2037ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles À2037ToolStripMenuItem.Click
 
 			MenuClique = DirectCast(sender, System.Windows.Forms.ToolStripItem)
 			AddHandler ButtonGenerer.Click, AddressOf Menu_Click ' cet event doit se produire pour valider la réponse

@@ -59,9 +59,9 @@ Partial Class Frm_Main
         Me.Décomposer10Avec5ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Décomposer20Avec10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ComplementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ComplémentsÀ10ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ComplémentsÀ20ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ComplémentsÀ100ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ComplémentsÀ10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ComplémentsÀ20ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ComplémentsÀ100ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.C2ca09cToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.C2ca09dToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DizaineSupérieureToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -154,8 +154,8 @@ Partial Class Frm_Main
         Me.C3ca05ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.C3ca06aToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.C3ca06bToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.À270ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.À2037ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.À270ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.À2037ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MultiplicationsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TablesXToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.X8ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -572,29 +572,29 @@ Partial Class Frm_Main
         '
         'ComplementToolStripMenuItem
         '
-        Me.ComplementToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ComplémentsÀ10ToolStripMenuItem1, Me.ComplémentsÀ20ToolStripMenuItem1, Me.ComplémentsÀ100ToolStripMenuItem1, Me.DizaineSupérieureToolStripMenuItem, Me.C2ca09fToolStripMenuItem, Me.C2ca09gToolStripMenuItem, Me.De50À70IlYAToolStripMenuItem})
+        Me.ComplementToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ComplémentsÀ10ToolStripMenuItem, Me.ComplémentsÀ20ToolStripMenuItem, Me.ComplémentsÀ100ToolStripMenuItem, Me.DizaineSupérieureToolStripMenuItem, Me.C2ca09fToolStripMenuItem, Me.C2ca09gToolStripMenuItem, Me.De50À70IlYAToolStripMenuItem})
         Me.ComplementToolStripMenuItem.Name = "ComplementToolStripMenuItem"
         Me.ComplementToolStripMenuItem.Size = New System.Drawing.Size(149, 22)
         Me.ComplementToolStripMenuItem.Text = "Compléments"
         '
-        'ComplémentsÀ10ToolStripMenuItem1
+        'ComplémentsÀ10ToolStripMenuItem
         '
-        Me.ComplémentsÀ10ToolStripMenuItem1.Name = "ComplémentsÀ10ToolStripMenuItem1"
-        Me.ComplémentsÀ10ToolStripMenuItem1.Size = New System.Drawing.Size(192, 22)
-        Me.ComplémentsÀ10ToolStripMenuItem1.Text = "Compléments à 10"
+        Me.ComplémentsÀ10ToolStripMenuItem.Name = "ComplémentsÀ10ToolStripMenuItem"
+        Me.ComplémentsÀ10ToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.ComplémentsÀ10ToolStripMenuItem.Text = "Compléments à 10"
         '
-        'ComplémentsÀ20ToolStripMenuItem1
+        'ComplémentsÀ20ToolStripMenuItem
         '
-        Me.ComplémentsÀ20ToolStripMenuItem1.Name = "ComplémentsÀ20ToolStripMenuItem1"
-        Me.ComplémentsÀ20ToolStripMenuItem1.Size = New System.Drawing.Size(192, 22)
-        Me.ComplémentsÀ20ToolStripMenuItem1.Text = "Compléments à 20"
+        Me.ComplémentsÀ20ToolStripMenuItem.Name = "ComplémentsÀ20ToolStripMenuItem"
+        Me.ComplémentsÀ20ToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.ComplémentsÀ20ToolStripMenuItem.Text = "Compléments à 20"
         '
-        'ComplémentsÀ100ToolStripMenuItem1
+        'ComplémentsÀ100ToolStripMenuItem
         '
-        Me.ComplémentsÀ100ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2ca09cToolStripMenuItem, Me.C2ca09dToolStripMenuItem})
-        Me.ComplémentsÀ100ToolStripMenuItem1.Name = "ComplémentsÀ100ToolStripMenuItem1"
-        Me.ComplémentsÀ100ToolStripMenuItem1.Size = New System.Drawing.Size(192, 22)
-        Me.ComplémentsÀ100ToolStripMenuItem1.Text = "Compléments à 100"
+        Me.ComplémentsÀ100ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2ca09cToolStripMenuItem, Me.C2ca09dToolStripMenuItem})
+        Me.ComplémentsÀ100ToolStripMenuItem.Name = "ComplémentsÀ100ToolStripMenuItem"
+        Me.ComplémentsÀ100ToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.ComplémentsÀ100ToolStripMenuItem.Text = "Compléments à 100"
         '
         'C2ca09cToolStripMenuItem
         '
@@ -1116,7 +1116,7 @@ Partial Class Frm_Main
         '
         'ComplémentsToolStripMenuItem1
         '
-        Me.ComplémentsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C3ca01bToolStripMenuItem, Me.C3ca02gToolStripMenuItem, Me.C3ca02hToolStripMenuItem, Me.C3ca02iToolStripMenuItem, Me.À270ToolStripMenuItem1, Me.À2037ToolStripMenuItem1, Me.C3ca05ToolStripMenuItem, Me.C3ca06aToolStripMenuItem, Me.C3ca06bToolStripMenuItem})
+        Me.ComplémentsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C3ca01bToolStripMenuItem, Me.C3ca02gToolStripMenuItem, Me.C3ca02hToolStripMenuItem, Me.C3ca02iToolStripMenuItem, Me.À270ToolStripMenuItem, Me.À2037ToolStripMenuItem, Me.C3ca05ToolStripMenuItem, Me.C3ca06aToolStripMenuItem, Me.C3ca06bToolStripMenuItem})
         Me.ComplémentsToolStripMenuItem1.Name = "ComplémentsToolStripMenuItem1"
         Me.ComplémentsToolStripMenuItem1.Size = New System.Drawing.Size(153, 22)
         Me.ComplémentsToolStripMenuItem1.Text = "Compléments"
@@ -1163,17 +1163,17 @@ Partial Class Frm_Main
         Me.C3ca06bToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
         Me.C3ca06bToolStripMenuItem.Text = "1 360 + ? = 1 400"
         '
-        'À270ToolStripMenuItem1
+        'À270ToolStripMenuItem
         '
-        Me.À270ToolStripMenuItem1.Name = "À270ToolStripMenuItem1"
-        Me.À270ToolStripMenuItem1.Size = New System.Drawing.Size(161, 22)
-        Me.À270ToolStripMenuItem1.Text = "200 à 270"
+        Me.À270ToolStripMenuItem.Name = "À270ToolStripMenuItem"
+        Me.À270ToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.À270ToolStripMenuItem.Text = "200 à 270"
         '
-        'À2037ToolStripMenuItem1
+        'À2037ToolStripMenuItem
         '
-        Me.À2037ToolStripMenuItem1.Name = "À2037ToolStripMenuItem1"
-        Me.À2037ToolStripMenuItem1.Size = New System.Drawing.Size(161, 22)
-        Me.À2037ToolStripMenuItem1.Text = "2 000 à 2 037"
+        Me.À2037ToolStripMenuItem.Name = "À2037ToolStripMenuItem"
+        Me.À2037ToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.À2037ToolStripMenuItem.Text = "2 000 à 2 037"
         '
         'MultiplicationsToolStripMenuItem
         '
@@ -2243,9 +2243,9 @@ Partial Class Frm_Main
     Friend WithEvents DiviserPar50ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MultiplierPar1112ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ComplementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ComplémentsÀ10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ComplémentsÀ20ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ComplémentsÀ100ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComplémentsÀ10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComplémentsÀ20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComplémentsÀ100ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents C2ca09cToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents C2ca09dToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DizaineSupérieureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -2262,8 +2262,8 @@ Partial Class Frm_Main
     Friend WithEvents C3ca02gToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents C3ca02hToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents C3ca02iToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents À270ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents À2037ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents À270ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents À2037ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents C3ca01bToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TablesPlusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class
